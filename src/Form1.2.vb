@@ -7,7 +7,7 @@ Imports System.ComponentModel
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim FontResources() As String
+    Dim FontResources(1) As String
     Dim gereed As Boolean
 
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox

@@ -24,6 +24,33 @@ Partial Public Class Form1
         Timer1.Start()
     End Sub
 
+    ''' <summary>
+    ''' Looks the train number up in treinnummers.txt beside the program, one line per number:
+    ''' number‡route‡front‡side‡from‡via. An unknown number shows the two Taal.bestemmingen texts.
+    ''' </summary>
+    Private Sub TextBox5_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.TextChanged
+        Label19.Text = Taal.bestemmingen(0)
+        Label21.Text = Taal.bestemmingen(1)
+        Label23.Text = Taal.bestemmingen(1)
+        Label62.Text = ""
+        Label64.Text = ""
+        For Each regel As String In File.ReadAllLines(Application.StartupPath & "\treinnummers.txt")
+            Dim velden() As String = regel.Split("‡")
+            If velden(0) = TextBox5.Text Then
+                Label19.Text = velden(1)
+                If CheckBox1.Checked Then
+                    Label21.Text = StrConv(velden(2), VbStrConv.Uppercase)
+                    Label23.Text = StrConv(velden(3), VbStrConv.Uppercase)
+                Else
+                    Label21.Text = velden(2)
+                    Label23.Text = velden(3)
+                End If
+                Label62.Text = velden(4)
+                Label64.Text = velden(5)
+            End If
+        Next
+    End Sub
+
     Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         Genereer()
     End Sub
@@ -576,7 +603,7 @@ Partial Public Class Form1
         If File.Exists(Application.StartupPath & "\" & "Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa") Then
 
 
-            plaatje = New Bitmap(Application.StartupPath & "\" & "Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa")
+            plaatje = New Bitmap((Application.StartupPath & "\" & "Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa").Replace("\"c, Path.DirectorySeparatorChar))
             PictureBox2.Image = plaatje
             System.Threading.Thread.Sleep(1000)
 

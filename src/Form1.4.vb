@@ -5,7 +5,7 @@ Imports System.ComponentModel
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim down As System.Net.WebClient
+    Dim down As New System.Net.WebClient
 
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
 
@@ -175,7 +175,7 @@ Partial Public Class Form1
             ' picture from a previously selected definition is not left on screen.
             PictureBox2.Visible = True
             If IO.File.Exists(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa") Then
-                plaatje = New Bitmap(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa")
+                plaatje = New Bitmap((Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa").Replace("\"c, Path.DirectorySeparatorChar))
                 PictureBox2.Image = plaatje
             Else
                 PictureBox2.Image = Nothing
@@ -310,6 +310,28 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' Starts a new design: the editor Form5 with the preview Form6, beginning with Form5's own
+    ''' choice of the base bitmap.
+    ''' </summary>
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        MessageBox.Show(Taal.nieuw)
+        If Form7.CheckBox3.Checked = False Then
+            Me.Enabled = False
+        End If
+        Form6.Show()
+        Form5.Show()
+        Form5.Location = New Point(100, 100)
+        Form5.Button1.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Submits a design for approval: a mail to the webmaster of the site, as LinkLabel7 writes.
+    ''' </summary>
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
+        Process.Start("mailto:webmaster@forms.example")
+    End Sub
+
+    ''' <summary>
     ''' Loads a saved sign layout. The steps are: pick a file, check its extension, decrypt it,
     ''' check the version header, load the companion .exa and .afb images, then fill Form5 with the
     ''' settings and Form6 with 15 labels.
@@ -346,16 +368,16 @@ Partial Public Class Form1
                     If whinfo(0) = "Savedversion3" Then
                         Dim bestnaamzonderext() As String
                         bestnaam = OpenFileDialog2.FileName
-                        ' The base name is the text after the last backslash, cut at the first
-                        ' dot. For example, "C:\x\Lijn.best" gives "Lijn", and "a.b.best" gives
-                        ' "a".
-                        bestnaam = bestnaam.Substring(bestnaam.LastIndexOf("\"c) + 1)
+                        ' The base name is the text after the last path separator, cut at the
+                        ' first dot. For example, "C:\x\Lijn.best" gives "Lijn", and "a.b.best"
+                        ' gives "a".
+                        bestnaam = Path.GetFileName(bestnaam)
                         bestnaamzonderext = bestnaam.Split("."c)
 
                         ' The .exa picture is optional. When present, Form5 gets the image and its
                         ' path, and Form5.gew is set to "0".
                         If IO.File.Exists(Application.StartupPath & "\Plug-Ins\" & bestnaamzonderext(0) & ".exa") Then
-                            plaatje = New Bitmap(Application.StartupPath & "\Plug-Ins\" & bestnaamzonderext(0) & ".exa")
+                            plaatje = New Bitmap((Application.StartupPath & "\Plug-Ins\" & bestnaamzonderext(0) & ".exa").Replace("\"c, Path.DirectorySeparatorChar))
                             Form5.PictureBox1.Image = plaatje
                             Form5.TextBox12.Text = Application.StartupPath & "\Plug-Ins\" & bestnaamzonderext(0) & ".exa"
                             Form5.gew = "0"

@@ -10,8 +10,8 @@ Partial Public Class Form1
 
     Dim counter As String
     Dim EmbedFonts As Drawing.Text.PrivateFontCollection
-    Dim wc As WebClient
-    Dim locatie As String
+    Dim wc As New WebClient
+    Dim locatie As String = Application.StartupPath
 
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
@@ -58,7 +58,7 @@ Partial Public Class Form1
                 Form2.Timer1.Start()
             Else
                 MessageBox.Show(Taal.aceit1)
-
+                Me.Enabled = True
             End If
         Else
             Try

@@ -28,6 +28,10 @@ Partial Public Class Form1
     Friend WithEvents Button39 As System.Windows.Forms.Button
     Friend WithEvents Label67 As System.Windows.Forms.Label
 
+    <DllImport("Gdi32.dll", EntryPoint:="AddFontMemResourceEx", CharSet:=CharSet.Auto, SetLastError:=True)>
+    Private Shared Function AddFontMemResourceEx(pbFont As IntPtr, cbFont As Integer, pdv As Integer, ByRef pcFonts As Integer) As IntPtr
+    End Function
+
     Public Function GetFont(FontResource() As String) As Drawing.Text.PrivateFontCollection
         '---------------------------------------------------
         'Pre:       String() ; Array met Font Resource.
@@ -66,10 +70,10 @@ Partial Public Class Form1
     '--------------------------------
 
     'Dit wordt gebruikt om de begin bytes toe te voegen bij het encrypteren.
-    Private IV() As Byte
+    Private IV() As Byte = {83, 201, 17, 142, 66, 9, 230, 115}
 
     'Dit wordt gebruikt voor het encrypteren/decrypteren, als deze verkeerd zijn, dan wordt de plaintext niet juist ontcijferd.
-    Private EncryptionKey() As Byte
+    Private EncryptionKey() As Byte = {27, 190, 64, 213, 5, 148, 99, 241, 36, 172, 80, 17, 222, 131, 58, 9, 187, 70, 244, 103, 46, 159, 12, 205}
 
     Public Function EncryptString(ByVal Input As String) As String
 

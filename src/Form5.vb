@@ -438,25 +438,24 @@ Public Class Form5
 
     ''' <summary>
     ''' Builds the RadioButton1 caption from FontDialog1, such as "Verdana, 12 pt", then appends
-    ''' opmaaks(0) to opmaaks(3) for bold, italic, underline and strikeout. opmaaks must hold four
-    ''' entries before a styled font reaches this point; the regular designer default indexes none
-    ''' of them.
+    ''' Taal.opmaaks(0) to Taal.opmaaks(3) for bold, italic, underline and strikeout, in the language
+    ''' that was applied last.
     ''' </summary>
     Sub opmaak()
 
         RadioButton1.Text = FontDialog1.Font.Name & ", " & Math.Round(FontDialog1.Font.Size) & " pt"
 
         If FontDialog1.Font.Bold = True Then
-            RadioButton1.Text = RadioButton1.Text & opmaaks(0)
+            RadioButton1.Text = RadioButton1.Text & Taal.opmaaks(0)
         End If
         If FontDialog1.Font.Italic = True Then
-            RadioButton1.Text = RadioButton1.Text & opmaaks(1)
+            RadioButton1.Text = RadioButton1.Text & Taal.opmaaks(1)
         End If
         If FontDialog1.Font.Underline = True Then
-            RadioButton1.Text = RadioButton1.Text & opmaaks(2)
+            RadioButton1.Text = RadioButton1.Text & Taal.opmaaks(2)
         End If
         If FontDialog1.Font.Strikeout = True Then
-            RadioButton1.Text = RadioButton1.Text & opmaaks(3)
+            RadioButton1.Text = RadioButton1.Text & Taal.opmaaks(3)
         End If
 
     End Sub
@@ -811,7 +810,7 @@ Public Class Form5
                     ' empty preview path any old .exa file is removed, and otherwise an existing
                     ' preview is left alone.
                     If (Not TextBox12.Text = "") And gew = "1" Then
-                        PictureBox1.Image.Save(Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa")
+                        PictureBox1.Image.Save((Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa").Replace("\"c, Path.DirectorySeparatorChar))
                         gew = "0"
                     ElseIf TextBox12.Text = "" Then
                         If File.Exists(Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa") Then
@@ -836,7 +835,7 @@ Public Class Form5
                         File.Delete(Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa")
                     End If
 
-                    PictureBox1.Image.Save(Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa")
+                    PictureBox1.Image.Save((Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa").Replace("\"c, Path.DirectorySeparatorChar))
                     gew = "0"
                 ElseIf TextBox12.Text = "" Then
                     If File.Exists(Application.StartupPath & "\Plug-Ins\" & TextBox4.Text & ".exa") Then
@@ -1325,7 +1324,7 @@ Public Class Form5
             TextBox6.Text = ""
 
             ' haal "\trains\trainset" uit de naam
-            Dim o() As String = OpenFileDialog2.FileName.Split("\")
+            Dim o() As String = OpenFileDialog2.FileName.Split("\"c, Path.DirectorySeparatorChar)
             Dim n As Integer = 0
 
             ' The first segment equal to "trains" in any case starts the kept part, with its

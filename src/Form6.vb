@@ -12,10 +12,10 @@ Class Form6
     Public helder(14) As String
     Public rand(14) As String
     ''' <summary>
-    ''' This keeps only the first two characters of the startup path, so the temporary files go in
-    ''' the root of the program's drive.
+    ''' On Windows this keeps only the first two characters of the startup path, so the temporary
+    ''' files go in the root of the program's drive; elsewhere they go in the temp folder.
     ''' </summary>
-    Private templocation As String = Application.StartupPath.Substring(0, 2)
+    Private Shared templocation As String = If(IO.Path.DirectorySeparatorChar = "\"c, Application.StartupPath.Substring(0, 2), IO.Path.GetTempPath().TrimEnd("/"c))
     Public bestandsnaam As String
     Private Sub Form6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         voorkant = Taal.voorkant
@@ -63,17 +63,17 @@ Class Form6
     ''' BitBlt copies the pixels that are on screen in the client area, so the form must be shown
     ''' and not covered when this runs.
     ''' </summary>
-    Private Function GetFormImage() As Bitmap
+    Friend Shared Function GetFormImage(ByVal venster As Form) As Bitmap
 
-        Dim fGraphics As Graphics = Me.CreateGraphics()
+        Dim fGraphics As Graphics = venster.CreateGraphics()
 
-        Dim fBmp As New Bitmap(Me.ClientSize.Width, Me.ClientSize.Height, fGraphics)
+        Dim fBmp As New Bitmap(venster.ClientSize.Width, venster.ClientSize.Height, fGraphics)
         Dim fMemoryGraphics As Graphics = Graphics.FromImage(fBmp)
 
         Dim dc1 As IntPtr = fMemoryGraphics.GetHdc
         Dim dc2 As IntPtr = fGraphics.GetHdc
 
-        BitBlt(dc1, 0, 0, Me.ClientSize.Width, Me.ClientSize.Height, dc2, 0, 0, SRCCOPY)
+        BitBlt(dc1, 0, 0, venster.ClientSize.Width, venster.ClientSize.Height, dc2, 0, 0, SRCCOPY)
 
         fGraphics.ReleaseHdc(dc2)
         fMemoryGraphics.ReleaseHdc(dc1)
@@ -86,9 +86,27 @@ Class Form6
         Timer1.Stop()
         Timer1.Interval = 1000
         ' The timer is stopped first, so each start captures the window once.
-        Dim img As Bitmap = (GetFormImage())
-        img.Save(templocation + "\bestemming.bmp", System.Drawing.Imaging.ImageFormat.Png)
-        Me.Visible = False
+        MaakAce(Me, bestandsnaam)
+        ' Only the borders of labels 0 to 3 are set back here.
+        For i As Integer = 0 To 3
+            Form6.LBL(i).BorderStyle = BorderStyle.FixedSingle
+        Next
+        ' Control returns to the main window, which shows the completion text before this form
+        ' closes.
+        Form1.Enabled = True
+        Form1.BringToFront()
+        Form1.Label6.Text = Taal.aangemaakt
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Captures the window, has AceIt convert the capture and moves the .ace to bestandsnaam in the
+    ''' MSTS folder. Form2 makes the GTW sign through this too.
+    ''' </summary>
+    Friend Shared Sub MaakAce(ByVal venster As Form, ByVal bestandsnaam As String)
+        Dim img As Bitmap = (GetFormImage(venster))
+        img.Save((templocation + "\bestemming.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
+        venster.Visible = False
 
         'BITMAP CONVERToR
         Dim output As String
@@ -132,15 +150,5 @@ Class Form6
         Loop
         'Delete the temp file.
         My.Computer.FileSystem.DeleteFile(templocation + "\bestemming.bmp")
-        ' Only the borders of labels 0 to 3 are set back here.
-        For i As Integer = 0 To 3
-            Form6.LBL(i).BorderStyle = BorderStyle.FixedSingle
-        Next
-        ' Control returns to the main window, which shows the completion text before this form
-        ' closes.
-        Form1.Enabled = True
-        Form1.BringToFront()
-        Form1.Label6.Text = Taal.aangemaakt
-        Me.Close()
     End Sub
 End Class

@@ -1,0 +1,75 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's forms on one thread with a message loop, as the program itself does: the
+''' default instances (Form1, Form5, ...) belong to the thread that made them. Modal message boxes
+''' are answered with Antwoord and their texts kept in Meldingen; other modal forms go to Dialoog.
+''' </summary>
+Public NotInheritable Class Ui
+    Public Shared ReadOnly Meldingen As New List(Of String)
+    Public Shared Antwoord As DialogResult = DialogResult.OK
+    Public Shared Dialoog As Action(Of Form)
+    Private Shared bode As Control
+
+    Private Shared Sub Begin()
+        If bode IsNot Nothing Then Return
+        Dim gereed As New ManualResetEvent(False)
+        Dim draad As New Thread(Sub()
+                                    bode = New Control()
+                                    Dim handvat As IntPtr = bode.Handle
+                                    Dim kijker As New Windows.Forms.Timer With {.Interval = 100}
+                                    AddHandler kijker.Tick, AddressOf Kijk
+                                    kijker.Start()
+                                    gereed.Set()
+                                    Application.Run()
+                                End Sub)
+        draad.IsBackground = True
+        draad.SetApartmentState(ApartmentState.STA)
+        draad.Start()
+        gereed.WaitOne()
+    End Sub
+
+    ''' <summary>Runs the action on the forms' thread, with no dialog answers left from before, and passes on what it throws.</summary>
+    Public Shared Sub Run(ByVal actie As Action)
+        Dim fout As Exception = Nothing
+        Meldingen.Clear()
+        Antwoord = DialogResult.OK
+        Dialoog = Nothing
+        Begin()
+        bode.Invoke(Sub()
+                        Try
+                            actie()
+                        Catch ex As Exception
+                            fout = ex
+                        End Try
+                    End Sub)
+        If fout IsNot Nothing Then Throw New Exception(fout.ToString(), fout)
+    End Sub
+
+    ''' <summary>Lets the forms' messages and timers run until the condition holds or time is up.</summary>
+    Public Shared Function Wacht(ByVal voorwaarde As Func(Of Boolean), Optional ByVal ms As Integer = 15000) As Boolean
+        Dim eind As Date = Date.Now.AddMilliseconds(ms)
+        While Not voorwaarde() AndAlso Date.Now < eind
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+        Return voorwaarde()
+    End Function
+
+    ''' <summary>Clicks a control as the user would, also on a tab page that is not in front.</summary>
+    Public Shared Sub Klik(ByVal knop As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(knop, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Kijk(ByVal sender As Object, ByVal e As EventArgs)
+        For Each venster As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If venster.GetType().Name = "MessageBoxForm" Then
+                Meldingen.Add(CStr(venster.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(venster)))
+                venster.DialogResult = Antwoord
+            ElseIf venster.Modal AndAlso Dialoog IsNot Nothing Then
+                Dialoog(venster)
+            End If
+        Next
+    End Sub
+End Class
