@@ -39,9 +39,9 @@ Partial Public Class Form1
         Label6.Text = Taal.verbinden
         If My.Computer.Network.Ping("downloads.example", 1000) Then
             Label6.Text = Taal.verbonden
-            My.Computer.Network.DownloadFile("http://downloads.example/update.txt", locatie & "update.txt", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
             Dim filePath = locatie & "update.txt"
             Try
+                My.Computer.Network.DownloadFile("http://downloads.example/update.txt", locatie & "update.txt", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
                 If System.IO.File.Exists(filePath) Then
                     Dim sr As New StreamReader(filePath)
                     Dim versie As String

@@ -282,7 +282,7 @@ Partial Public Class Form1
     ''' Passes an empty string as sender; the refresh only runs when gereed is set.
     ''' </summary>
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        If gereed = 1 Then
+        If gereed Then
             TextBox5_TextChanged("", e)
         End If
     End Sub
