@@ -504,20 +504,20 @@ Partial Public Class Form1
 
                                         Dim fs3 As System.Drawing.FontStyle = FontStyle.Regular
 
-                                        ' Style flags are stored as lowercase "true", and each one
+                                        ' Style flags are stored as "True" or "False", and each one
                                         ' adds its FontStyle bit. Because the bits are distinct,
                                         ' Bold (1) plus Italic (2) gives 3, the same as combining
                                         ' them with Or.
-                                        If whinfo(18 + i * 23) = "true" Then
+                                        If CBool(whinfo(18 + i * 23)) Then
                                             fs3 = fs3 + FontStyle.Bold
                                         End If
-                                        If whinfo(19 + i * 23) = "true" Then
+                                        If CBool(whinfo(19 + i * 23)) Then
                                             fs3 = fs3 + FontStyle.Italic
                                         End If
-                                        If whinfo(20 + i * 23) = "true" Then
+                                        If CBool(whinfo(20 + i * 23)) Then
                                             fs3 = fs3 + FontStyle.Underline
                                         End If
-                                        If whinfo(21 + i * 23) = "true" Then
+                                        If CBool(whinfo(21 + i * 23)) Then
                                             fs3 = fs3 + FontStyle.Strikeout
                                         End If
 

@@ -126,10 +126,10 @@ Partial Public Class Form1
 
                                     Else
                                         Dim stijl As FontStyle
-                                        If Strings(18 + i * 23) = "true" Then stijl += 1
-                                        If Strings(19 + i * 23) = "true" Then stijl += 2
-                                        If Strings(20 + i * 23) = "true" Then stijl += 4
-                                        If Strings(21 + i * 23) = "true" Then stijl += 8
+                                        If CBool(Strings(18 + i * 23)) Then stijl += 1
+                                        If CBool(Strings(19 + i * 23)) Then stijl += 2
+                                        If CBool(Strings(20 + i * 23)) Then stijl += 4
+                                        If CBool(Strings(21 + i * 23)) Then stijl += 8
                                         Try
                                             Dim newfont As New Font(lfont, lettermaat, stijl)
                                             Form6.LBL(i).Font = newfont

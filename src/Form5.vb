@@ -81,7 +81,7 @@ Public Class Form5
 
                 S = Afb.Size
 
-                If S.Height = S.Width And S.Width = 64 Or S.Width = 128 Or S.Width = 256 Or S.Width = 512 Or S.Width = 1024 Then
+                If S.Height = S.Width And (S.Width = 64 Or S.Width = 128 Or S.Width = 256 Or S.Width = 512 Or S.Width = 1024) Then
                     TextBox1.Text = OpenFileDialog1.FileName
 
                     ' Form6 is made 6 pixels wider and 28 taller than the bitmap, which becomes

@@ -62,6 +62,30 @@ Public NotInheritable Class Ui
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(knop, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Answers the next modal dialog as the user does: in the file dialog, types the file's name and presses Open.</summary>
+    Public Shared Sub KiesBestand(ByVal bestandskeuze As FileDialog, ByVal pad As String)
+        Dialoog = Sub(venster)
+                      CType(Veld(bestandskeuze, "fileNameComboBox"), ComboBox).Text = pad
+                      Klik(CType(Veld(bestandskeuze, "openSaveButton"), Button))
+                  End Sub
+    End Sub
+
+    ''' <summary>Answers the next modal dialog: in the font dialog, picks the font and presses OK.</summary>
+    Public Shared Sub KiesLettertype(ByVal letterkeuze As FontDialog, ByVal lettertype As Font)
+        Dialoog = Sub(venster)
+                      letterkeuze.Font = lettertype
+                      Klik(CType(Veld(letterkeuze, "okButton"), Button))
+                  End Sub
+    End Sub
+
+    Private Shared Function Veld(ByVal keuze As CommonDialog, ByVal naam As String) As Object
+        Dim soort As Type = keuze.GetType()
+        While soort.GetField(naam, BindingFlags.NonPublic Or BindingFlags.Instance) Is Nothing
+            soort = soort.BaseType
+        End While
+        Return soort.GetField(naam, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(keuze)
+    End Function
+
     Private Shared Sub Kijk(ByVal sender As Object, ByVal e As EventArgs)
         For Each venster As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If venster.GetType().Name = "MessageBoxForm" Then
