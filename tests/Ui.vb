@@ -78,6 +78,14 @@ Public NotInheritable Class Ui
                   End Sub
     End Sub
 
+    ''' <summary>Answers the next modal dialog: in the folder dialog, picks the folder and presses OK.</summary>
+    Public Shared Sub KiesMap(ByVal mapkeuze As FolderBrowserDialog, ByVal pad As String)
+        Dialoog = Sub(venster)
+                      mapkeuze.SelectedPath = pad
+                      Klik(CType(Veld(mapkeuze, "okButton"), Button))
+                  End Sub
+    End Sub
+
     Private Shared Function Veld(ByVal keuze As CommonDialog, ByVal naam As String) As Object
         Dim soort As Type = keuze.GetType()
         While soort.GetField(naam, BindingFlags.NonPublic Or BindingFlags.Instance) Is Nothing
