@@ -414,6 +414,9 @@ Partial Public Class Form1
 
                                 Form6.Show()
                                 Form5.Show()
+                                ' The editor's first tick gives a new design its defaults; an opened
+                                ' design keeps the sizes and borders it was saved with.
+                                Form5.Timer1.Stop()
 
                                 Form5.Location = New Point(100, 100)
                                 Threading.Thread.Sleep(100)

@@ -96,6 +96,8 @@ Public Class OntwerpTests
                    Ui.KiesBestand(f.OpenFileDialog2, Path.Combine(PlugIns, "Testontwerp.best"))
                    Ui.Klik(f.Button34)
                    Assert.Empty(Ui.Meldingen)
+                   ' The editor stays open a while before the user looks: the sizes it was saved with remain.
+                   Ui.Wacht(Function() False, 500)
                    Assert.Equal({"Testontwerp", "Tester", "\trains\trainset\GTW_Arriva\ontwerp.ace", "www.ontwerp.example", "Utrecht", "1234", Map & "\Plug-Ins\Testontwerp.afb", Map & "\Plug-Ins\Testontwerp.exa"},
                                 {Editor.TextBox4.Text, Editor.TextBox5.Text, Editor.TextBox6.Text, Editor.TextBox11.Text, Editor.TextBox3.Text, Editor.TextBox10.Text, Editor.TextBox1.Text, Editor.TextBox12.Text})
                    Assert.Equal(0, Editor.ComboBox2.SelectedIndex)

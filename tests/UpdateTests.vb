@@ -6,9 +6,14 @@ Public Class UpdateTests
     Private server As Process
     Private ReadOnly bron As String = Path.Combine(Stubs, "updateserver")
 
+    ''' <summary>Points downloads.example at this machine, as the README's start does.</summary>
+    Private Shared Sub Hosts()
+        If Not File.ReadAllText("/etc/hosts").Contains("downloads.example") Then File.AppendAllText("/etc/hosts", "127.0.0.1 downloads.example" & vbLf)
+    End Sub
+
     ''' <summary>Starts the update server stand-in as downloads.example on 127.0.0.1:80.</summary>
     Private Sub StartServer()
-        If Not File.ReadAllText("/etc/hosts").Contains("downloads.example") Then File.AppendAllText("/etc/hosts", "127.0.0.1 downloads.example" & vbLf)
+        Hosts()
         server = Process.Start(New ProcessStartInfo("python3", "-m http.server 80 --bind 127.0.0.1 --directory """ & bron & """") With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
         Dim eind As Date = Date.Now.AddSeconds(10)
         Do
@@ -67,7 +72,7 @@ Public Class UpdateTests
     <Fact>
     Public Sub ServerOnbereikbaar_MeldtKanNietVerbinden()
         Ui.Run(Sub()
-                   If Not File.ReadAllText("/etc/hosts").Contains("downloads.example") Then File.AppendAllText("/etc/hosts", "127.0.0.1 downloads.example" & vbLf)
+                   Hosts()
                    Dim f As Form1 = Start()
                    Ui.Klik(f.Button29)
                    Assert.Equal(Taal.kannietverb, f.Label6.Text)
