@@ -60,7 +60,10 @@ Public Class OntwerpTests
         Editor.NumericUpDown1.Value = 100
         Editor.TextBox4.Text = "Testontwerp"
         Editor.TextBox5.Text = "Tester"
-        Editor.TextBox6.Text = "\trains\trainset\GTW_Arriva\ontwerp.ace"
+        ' The .ace path is chosen in the MSTS folder and kept from "trains" on.
+        File.WriteAllText(ace, "")
+        Ui.KiesBestand(Editor.OpenFileDialog2, ace)
+        Ui.Klik(Editor.Button10)
         Editor.TextBox11.Text = "www.ontwerp.example"
         Editor.ComboBox2.SelectedIndex = 0
         Editor.TextBox3.Text = "Utrecht"

@@ -5,12 +5,15 @@ Public Class StartTests
     <Fact>
     Public Sub Start_VultHetHoofdvensterUitRegisterEnBestanden()
         Directory.CreateDirectory(PlugIns)
+        For Each bestand As String In Directory.GetFiles(PlugIns)
+            File.Delete(bestand)
+        Next
         File.WriteAllText(Path.Combine(PlugIns, "Startontwerp.best"), "")
         Ui.Run(Sub()
                    Dim f As Form1 = Start()
                    Assert.Equal("Genereer!", f.Button1.Text)
                    Assert.Equal({"Groningen", "Sneek"}, f.CheckedListBox1.Items.Cast(Of String)().ToArray())
-                   Assert.Contains("Startontwerp", f.ComboBox1.Items.Cast(Of String)())
+                   Assert.Equal({"Startontwerp"}, f.ComboBox1.Items.Cast(Of String)().ToArray())
                    Assert.Equal(AceItMap, f.TextBox3.Text)
                    Assert.Equal(MstsMap, f.TextBox4.Text)
                    Assert.True(f.Enabled)
