@@ -143,20 +143,32 @@ Public Class OntwerpTests
     End Sub
 
     <Fact>
-    Public Sub OngeldigOntwerp_MeldtOngeldigEnOnjuistFormaat()
+    Public Sub OngeldigOntwerp_MeldtOnjuisteBitmapEnOngeldigBestand()
         Ui.Run(Sub()
                    Dim f As Form1 = Start()
+                   ' A design whose bitmap is not square.
+                   MaakOntwerp(f)
+                   Maak(Path.Combine(PlugIns, "Testontwerp.afb"), 256, 128)
+                   Ui.KiesBestand(f.OpenFileDialog2, Path.Combine(PlugIns, "Testontwerp.best"))
+                   Ui.Klik(f.Button34)
                    ' A .best of another version.
                    File.WriteAllText(Path.Combine(PlugIns, "Testontwerp.best"), f.EncryptString("Savedversion2‡Tester"))
                    Ui.KiesBestand(f.OpenFileDialog2, Path.Combine(PlugIns, "Testontwerp.best"))
                    Ui.Klik(f.Button34)
-                   ' A bitmap that is not square, for a new design.
+                   Assert.Equal({Taal.nietjuist, Taal.ongeldig1}, Ui.Meldingen)
+                   Assert.False(Editor.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NieuwOntwerp_WeigertBitmapVanVerkeerdFormaatEnOpslaanZonderNaam()
+        Ui.Run(Sub()
+                   Dim f As Form1 = Start()
                    Maak(bitmap, 256, 128)
                    Ui.KiesBestand(Editor.OpenFileDialog1, bitmap)
                    Ui.Klik(f.Button33)
-                   ' Saving without a name.
                    Ui.Klik(Editor.Button7)
-                   Assert.Equal({Taal.ongeldig1, Taal.nieuw, Taal.formaat, Taal.naam}, Ui.Meldingen)
+                   Assert.Equal({Taal.nieuw, Taal.formaat, Taal.naam}, Ui.Meldingen)
                    Assert.Equal("", Editor.TextBox1.Text)
                End Sub)
     End Sub
