@@ -20,6 +20,7 @@ Public Class OntwerpTests
     Public Sub New()
         Maak(bitmap, 256, 256)
         Maak(voorbeeld, 40, 20)
+        Directory.CreateDirectory(PlugIns)
         For Each bestand As String In Directory.GetFiles(PlugIns, "Testontwerp.*")
             File.Delete(bestand)
         Next
