@@ -4,11 +4,10 @@ Imports System.Threading
 ''' <summary>
 ''' Runs the program's forms on one thread with a message loop, as the program itself does: the
 ''' default instances (Form1, Form5, ...) belong to the thread that made them. Modal message boxes
-''' are answered with Antwoord and their texts kept in Meldingen; other modal forms go to Dialoog.
+''' are answered with OK and their texts kept in Meldingen; other modal forms go to Dialoog.
 ''' </summary>
 Public NotInheritable Class Ui
     Public Shared ReadOnly Meldingen As New List(Of String)
-    Public Shared Antwoord As DialogResult = DialogResult.OK
     Public Shared Dialoog As Action(Of Form)
     Private Shared bode As Control
 
@@ -34,7 +33,6 @@ Public NotInheritable Class Ui
     Public Shared Sub Run(ByVal actie As Action)
         Dim fout As Exception = Nothing
         Meldingen.Clear()
-        Antwoord = DialogResult.OK
         Dialoog = Nothing
         Begin()
         bode.Invoke(Sub()
@@ -98,7 +96,7 @@ Public NotInheritable Class Ui
         For Each venster As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If venster.GetType().Name = "MessageBoxForm" Then
                 Meldingen.Add(CStr(venster.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(venster)))
-                venster.DialogResult = Antwoord
+                venster.DialogResult = DialogResult.OK
             ElseIf venster.Modal AndAlso Dialoog IsNot Nothing Then
                 Dialoog(venster)
             End If
