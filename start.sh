@@ -1,13 +1,14 @@
 #!/usr/bin/env bash
-# Builds and starts Bestemming GTW under Mono with the stand-ins from stubs/: AceIt and MSTS in the
-# registry (when it has none yet), and the update server as downloads.example on 127.0.0.1.
+# Builds and starts Bestemming GTW under Mono with the stand-ins from stubs/: AceIt in the registry
+# (when it has none yet), the MSTS stand-in registered as an MSTS installation registers itself, and
+# the update server as downloads.example on 127.0.0.1.
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build src/BestemmingGTW.vbproj
 dotnet build stubs/aceit/aceit.vbproj
 csharp -e "var k = @\"HKEY_LOCAL_MACHINE\SOFTWARE\GTW\";
   if (Microsoft.Win32.Registry.GetValue(k, \"AceIt\", null) == null) Microsoft.Win32.Registry.SetValue(k, \"AceIt\", \"$PWD/stubs/aceit/bin/Debug/net48\");
-  if (Microsoft.Win32.Registry.GetValue(k, \"MSTS\", null) == null) Microsoft.Win32.Registry.SetValue(k, \"MSTS\", \"$PWD/stubs/msts\");"
+  Microsoft.Win32.Registry.SetValue(@\"HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Microsoft Games\Train Simulator\1.0\", \"Path\", \"$PWD/stubs/msts\");"
 grep -q "downloads.example" /etc/hosts || echo "127.0.0.1 downloads.example" >> /etc/hosts
 python3 -m http.server 80 --bind 127.0.0.1 --directory stubs/updateserver >/dev/null 2>&1 &
 server=$!

@@ -41,7 +41,7 @@ Public Class OntwerpTests
 
     ''' <summary>
     ''' Makes the design "Testontwerp" as a user does: Nieuw ontwerp, the base bitmap, two fields (a bold
-    ''' system font with $voorkant, an LCD field with $nr), defaults, a contact link and a preview.
+    ''' system font with $voorkant, an LCD field with $nr, $van and $via), defaults, a contact link and a preview.
     ''' </summary>
     Private Sub MaakOntwerp(ByVal f As Form1)
         Ui.KiesBestand(Editor.OpenFileDialog1, bitmap)
@@ -55,7 +55,7 @@ Public Class OntwerpTests
         Ui.Klik(Editor.Button2)
         Editor.NumericUpDown7.Value = 2
         Editor.SetData()
-        Editor.TextBox2.Text = "Trein $nr"
+        Editor.TextBox2.Text = "Trein $nr van $van via $via"
         Editor.NumericUpDown5.Value = 16
         Ui.Klik(Editor.RadioButton2)
         Editor.NumericUpDown1.Value = 100
@@ -107,7 +107,7 @@ Public Class OntwerpTests
                    Assert.Equal(0, Editor.ComboBox2.SelectedIndex)
                    Assert.Equal(2D, Editor.NumericUpDown6.Value)
                    Assert.Equal(New Size(100, 50), Editor.PictureBox1.Image.Size)
-                   Assert.Equal({"$voorkant", "Trein $nr"}, Beeld.texten.Take(2).ToArray())
+                   Assert.Equal({"$voorkant", "Trein $nr van $van via $via"}, Beeld.texten.Take(2).ToArray())
                    Assert.Equal({"2", "0"}, Beeld.helder.Take(2).ToArray())
                    Assert.Equal({14, 16}, Beeld.lettergrootte.Take(2).ToArray())
                    Assert.True(Global.Bestemming_GTW.Form6.LBL(0).Font.Bold)
@@ -130,12 +130,14 @@ Public Class OntwerpTests
                    Assert.Equal({"Utrecht", "1234"}, {f.TextBox1.Text, f.TextBox15.Text})
                    Assert.True(f.LinkLabel8.Visible)
                    Assert.Equal("http://www.ontwerp.example", f.LinkLabel8.Tag)
-                   Assert.Equal({True, False, False}, {f.Label58.Visible, f.Label56.Visible, f.Label57.Visible})
+                   Assert.Equal({True, True, True}, {f.Label58.Visible, f.Label56.Visible, f.Label57.Visible})
                    Assert.NotNull(f.PictureBox2.Image)
                    f.TextBox1.Text = "Amersfoort"
                    f.TextBox15.Text = "4321"
+                   f.TextBox14.Text = "Utrecht"
+                   f.TextBox13.Text = "Baarn"
                    Ui.Klik(f.Button1)
-                   Assert.Equal({"Amersfoort", "Trein 4321"}, {Global.Bestemming_GTW.Form6.LBL(0).Text, Global.Bestemming_GTW.Form6.LBL(1).Text})
+                   Assert.Equal({"Amersfoort", "Trein 4321 van Utrecht via Baarn"}, {Global.Bestemming_GTW.Form6.LBL(0).Text, Global.Bestemming_GTW.Form6.LBL(1).Text})
                    Dim bord As Size = Beeld.ClientSize
                    Assert.True(Ui.Wacht(Function() f.Label6.Text = Taal.aangemaakt))
                    Assert.Equal(bord, GenereerTests.AceMaat(ace))

@@ -43,7 +43,7 @@ Public Class UpdateTests
         StartServer()
         Ui.Run(Sub()
                    Dim f As Form1 = Start()
-                   f.Label54.Text = "2.0"
+                   f.Label54.Text = "1.9"
                    Ui.Klik(f.Button29)
                    Assert.True(Ui.Wacht(Function() File.Exists(Path.Combine(Map, "update.bat"))))
                    Dim voortgang As Form4 = Global.Bestemming_GTW.My.MyProject.Forms.Form4
@@ -58,15 +58,17 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub GeenNieuwereVersie_MeldtGeenUpdate()
+    Public Sub ZelfdeVersie_MeldtGeenUpdateEnHaaltNiets()
         StartServer()
         Ui.Run(Sub()
                    Dim f As Form1 = Start()
-                   f.Label54.Text = "9.9"
+                   f.Label54.Text = "2.0"
                    Ui.Klik(f.Button29)
                    Assert.Equal(Taal.geenupdate, f.Label6.Text)
                    Assert.Empty(f.ListBox7.Items)
+                   Assert.True(f.Enabled)
                End Sub)
+        Assert.False(File.Exists(Path.Combine(Map, "Bestemming GTW.new")))
     End Sub
 
     <Fact>
