@@ -17,6 +17,9 @@ Public Class GenereerTests
                    f.TextBox1.Text = "Dordrecht"
                    f.TextBox2.Text = "Gorinchem - Dordrecht"
                    Ui.Klik(f.Button1)
+                   ' A garbage collection before the capture must leave the sign's fonts usable.
+                   GC.Collect()
+                   GC.WaitForPendingFinalizers()
                    Assert.False(f.Enabled)
                    Dim bord As Size = Global.Bestemming_GTW.My.MyProject.Forms.Form2.ClientSize
                    Assert.True(Ui.Wacht(Function() f.Label6.Text = Taal.aangemaakt))

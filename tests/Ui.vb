@@ -27,6 +27,17 @@ Public NotInheritable Class Ui
         draad.SetApartmentState(ApartmentState.STA)
         draad.Start()
         gereed.WaitOne()
+        ' At the runner's exit the windows are closed and the message loop ends on its own thread,
+        ' so that Mono does not abort the thread in the middle of painting.
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                            bode.BeginInvoke(Sub()
+                                                                                 For Each venster As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                                                     venster.Dispose()
+                                                                                 Next
+                                                                                 Application.ExitThread()
+                                                                             End Sub)
+                                                            draad.Join(10000)
+                                                        End Sub
     End Sub
 
     ''' <summary>Runs the action on the forms' thread, with no dialog answers left from before, and passes on what it throws.</summary>
