@@ -30,9 +30,7 @@ Partial Public Class Form1
     Private Function Genereer()
         If Not RadioButton10.Checked Then
             If Not Form7.CheckBox3.Checked Then Me.Enabled = False
-            Dim ffam As New Drawing.Text.PrivateFontCollection
-            Dim lettertypen As String() = {"24 LED.ttf", "24 LED Bright.ttf"}
-            ffam = EmbedFonts
+            Dim ffam As Drawing.Text.PrivateFontCollection = EmbedFonts
             If (File.Exists(TextBox3.Text & "\aceit.exe")) Then
                 Form2.Visible = False
                 Form2.Label1.BackColor = Drawing.Color.Transparent
