@@ -48,9 +48,8 @@ Partial Public Class Form1
                     RichTextBox2.Text = sr.ReadToEnd
                     sr.Close()
                     If System.IO.File.Exists(locatie & "update.txt") Then System.IO.File.Delete(locatie & "update.txt")
-                    versie = Replace(Label54.Text, ".", "")
-                    RichTextBox2.Text = Replace(RichTextBox2.Text, ".", "")
-                    If RichTextBox2.Text > versie Then
+                    versie = Label54.Text
+                    If New Version(RichTextBox2.Text) > New Version(versie) Then
                         ' do stuff for newer version
 
                         My.Computer.Network.DownloadFile("http://downloads.example/files.txt", locatie & "files.txt", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
@@ -63,6 +62,8 @@ Partial Public Class Form1
                         If System.IO.File.Exists(locatie & "files.txt") Then System.IO.File.Delete(locatie & "files.txt")
 
                         wc.Credentials = New System.Net.NetworkCredential("USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
+                        RemoveHandler wc.DownloadProgressChanged, AddressOf OnDownloadProgressChanged
+                        RemoveHandler wc.DownloadFileCompleted, AddressOf OnFileDownloadCompleted
                         AddHandler wc.DownloadProgressChanged, New DownloadProgressChangedEventHandler(AddressOf OnDownloadProgressChanged)
                         AddHandler wc.DownloadFileCompleted, New AsyncCompletedEventHandler(AddressOf OnFileDownloadCompleted)
                         Form4.Show()
@@ -307,6 +308,7 @@ FileShare.ReadWrite)
 
         Dim update As String
 
+        Me.Enabled = True
         update = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\GTW\", "Update", "")
         If update = "" Then My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\GTW\", "Update", "1")
         If update = "0" Then
@@ -316,7 +318,6 @@ FileShare.ReadWrite)
 
             updaten()
         End If
-        Me.Enabled = True
         gereed = True
     End Sub
 

@@ -582,17 +582,17 @@ Partial Public Class Form1
         ElseIf Label57.Visible Then
             Label57.Top = 165
             TextBox14.Top = 162
-            Button37.Top = 186
+            Button37.Top = 160
             Button27.Top = 188
         ElseIf Label56.Visible Then
             Label56.Top = 165
             TextBox13.Top = 162
-            Button36.Top = 186
+            Button36.Top = 160
             Button27.Top = 188
         ElseIf Label58.Visible Then
             Label58.Top = 165
             TextBox15.Top = 162
-            Button38.Top = 186
+            Button38.Top = 160
             Button27.Top = 188
         Else
             Button27.Top = 162
@@ -600,6 +600,7 @@ Partial Public Class Form1
         ' The preview comes from a .exa file with the template's name, loaded as a Bitmap; the
         ' thread then sleeps for a second, which holds up the UI.
         PictureBox2.Visible = True
+        If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
         If File.Exists(Application.StartupPath & "\" & "Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa") Then
 
 

@@ -141,24 +141,24 @@ Partial Public Class Form1
                             Button38.Top = 186
                             Button27.Top = 214
                         Else
-                            ' With a single row the label sits at 165 and its text box at 162,
-                            ' while the clear button goes to 186 and Button27 to 188.
+                            ' With a single row the label sits at 165, its text box at 162 and
+                            ' its clear button at 160, and Button27 goes to 188.
                             If Label57.Visible = True Then
                                 Label57.Top = 165
                                 TextBox14.Top = 162
-                                Button37.Top = 186
+                                Button37.Top = 160
                                 Button27.Top = 188
                             Else
                                 If Label56.Visible = True Then
                                     Label56.Top = 165
                                     TextBox13.Top = 162
-                                    Button36.Top = 186
+                                    Button36.Top = 160
                                     Button27.Top = 188
                                 Else
                                     If Label58.Visible = True Then
                                         Label58.Top = 165
                                         TextBox15.Top = 162
-                                        Button38.Top = 186
+                                        Button38.Top = 160
                                         Button27.Top = 188
                                     Else
                                         ' With no optional rows, Button27 takes the first row's
@@ -174,6 +174,7 @@ Partial Public Class Form1
             ' The .exa picture is optional. When it is absent the image is set to Nothing, so a
             ' picture from a previously selected definition is not left on screen.
             PictureBox2.Visible = True
+            If PictureBox2.Image IsNot Nothing Then PictureBox2.Image.Dispose()
             If IO.File.Exists(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa") Then
                 plaatje = New Bitmap((Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem.ToString & ".exa").Replace("\"c, Path.DirectorySeparatorChar))
                 PictureBox2.Image = plaatje
@@ -290,7 +291,10 @@ Partial Public Class Form1
 
             down.Credentials = New NetworkCredential("USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
             ' Both handlers are attached to the shared WebClient in down before the request
-            ' starts, so the first progress event already reaches OnDownloadProgressChanged2.
+            ' starts, so the first progress event already reaches OnDownloadProgressChanged2;
+            ' those of an earlier click are removed first, so each event arrives once.
+            RemoveHandler down.DownloadProgressChanged, AddressOf OnDownloadProgressChanged2
+            RemoveHandler down.DownloadFileCompleted, AddressOf OnFileDownloadCompleted2
             AddHandler down.DownloadProgressChanged, AddressOf OnDownloadProgressChanged2
             AddHandler down.DownloadFileCompleted, AddressOf OnFileDownloadCompleted2
 
@@ -400,6 +404,7 @@ Partial Public Class Form1
                             bm = New Bitmap(img)
                             Dim afbm As New Size
                             fs.Dispose()
+                            img.Dispose()
                             afbm = bm.Size
                             ' Only square backgrounds 64, 128, 256, 512 or 1024 pixels wide are
                             ' accepted. A 256x256 image passes, while 256x128 shows Taal.nietjuist
@@ -427,12 +432,12 @@ Partial Public Class Form1
                                 Form6.BackgroundImage = bm
                                 ' NumericUpDown1 and 2 may range up to the image size.
                                 ' NumericUpDown3 and 4 are limited to the space left after the
-                                ' current values; for example, width 256 with NumericUpDown1 at 40
-                                ' allows 216.
+                                ' current left (NumericUpDown2) and top (NumericUpDown1); for
+                                ' example, width 256 with NumericUpDown2 at 40 allows 216.
                                 Form5.NumericUpDown1.Maximum = afbm.Width
                                 Form5.NumericUpDown2.Maximum = afbm.Height
-                                Form5.NumericUpDown3.Maximum = afbm.Width - Form5.NumericUpDown1.Value
-                                Form5.NumericUpDown4.Maximum = afbm.Height - Form5.NumericUpDown2.Value
+                                Form5.NumericUpDown3.Maximum = afbm.Width - Form5.NumericUpDown2.Value
+                                Form5.NumericUpDown4.Maximum = afbm.Height - Form5.NumericUpDown1.Value
                                 Form5.TextBox5.Text = whinfo(1)
                                 ' Field 2 is used as an index into ComboBox2, so it must name an
                                 ' existing entry.

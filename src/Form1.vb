@@ -79,6 +79,7 @@ Partial Public Class Form1
                             Dim pic2 As Bitmap = New Bitmap(pic)
                             Dim Grootte As Size = New Size
                             MyStream.Dispose()
+                            pic.Dispose()
 
 
                             Grootte = pic2.Size
@@ -259,22 +260,21 @@ Partial Public Class Form1
 
     Private Sub OnFileDownloadCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
         counter = counter + 1
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(Taal.foutdown)
+            Me.Enabled = True
+            Form4.Close()
+            Return
+        End If
         If counter = Me.ListBox7.Items.Count Then
             If e.Cancelled Then Return
 
-            If e.Error IsNot Nothing Then
-                MessageBox.Show(Taal.foutdown)
-                Me.Enabled = True
-                Form4.Close()
-                Return
-            End If
 
-
-                RichTextBox2.Text = "@echo off" & Environment.NewLine & "dir """ & locatie & """" & Environment.NewLine & "del ""Bestemming GTW.exe""" & Environment.NewLine & "rename ""Bestemming GTW.new"" ""Bestemming GTW.exe""" & Environment.NewLine & "START ""Bestemming GTW"" ""Bestemming GTW.exe""" & Environment.NewLine & "exit"
+                RichTextBox2.Text = "@echo off" & Environment.NewLine & "cd /d """ & locatie & """" & Environment.NewLine & "del ""Bestemming GTW.exe""" & Environment.NewLine & "rename ""Bestemming GTW.new"" ""Bestemming GTW.exe""" & Environment.NewLine & "START ""Bestemming GTW"" ""Bestemming GTW.exe""" & Environment.NewLine & "exit"
                 RichTextBox2.SaveFile(locatie & "\update.bat", RichTextBoxStreamType.PlainText)
                 RichTextBox2.Text = ""
 
-                Process.Start("update.bat")
+                Process.Start(locatie & "\update.bat")
 
                 End
 

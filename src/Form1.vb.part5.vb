@@ -46,8 +46,9 @@ Partial Public Class Form1
         '-------------
         For Ctr = 0 To FontResource.GetUpperBound(0)
             IoFontData = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(Paclass & "." & FontResource(Ctr))
-            Dim BytesFontData(IoFontData.Length) As Byte
+            Dim BytesFontData(IoFontData.Length - 1) As Byte
             IoFontData.Read(BytesFontData, 0, Int(CInt(IoFontData.Length)))
+            IoFontData.Close()
             Dim UnManagedHandle As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(GetType(Byte)) * BytesFontData.Length)
             Marshal.Copy(BytesFontData, 0, UnManagedHandle, BytesFontData.Length)
 
@@ -55,7 +56,9 @@ Partial Public Class Form1
 
             Dim IFontCount As Integer = 1
             AddFontMemResourceEx(UnManagedHandle, BytesFontData.Length, 0, IFontCount)
-            Marshal.FreeHGlobal(UnManagedHandle)
+            ' The collection reads its fonts from this memory while it is used, so it is freed
+            ' only when the form goes.
+            AddHandler Disposed, Sub() Marshal.FreeHGlobal(UnManagedHandle)
         Next
 
         '-------------------------------------

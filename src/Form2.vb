@@ -12,10 +12,10 @@ Public Class Form2
         Dim bestandsnaam As String = "\trains\trainset\GTW_Veolia\bestemming.ace"
         If Form1.RadioButton1.Checked Then bestandsnaam = "\trains\trainset\GTW_Arriva_MLL\bestemming.ace"
         If Form1.RadioButton2.Checked Then bestandsnaam = "\trains\trainset\GTW_Arriva\bestemming.ace"
-        Form6.MaakAce(Me, bestandsnaam)
+        Dim gemaakt As Boolean = Form6.MaakAce(Me, bestandsnaam)
         Form1.Enabled = True
         Form1.BringToFront()
-        Form1.Label6.Text = Taal.aangemaakt
+        If gemaakt Then Form1.Label6.Text = Taal.aangemaakt
         Me.Close()
     End Sub
 End Class

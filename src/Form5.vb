@@ -36,10 +36,10 @@ Public Class Form5
     ' Opmaak
     Public opmaaks() As String
     ''' <summary>
-    ''' Set to "0" by SetData while it loads a field's position and size, so the four position/size
-    ''' ValueChanged handlers skip waardes; otherwise setting Top alone would make waardes write the
-    ''' editors' width and height, still those of the previously shown field, onto the newly
-    ''' selected label.
+    ''' Set to "0" by SetData and by the field-count handler while they load a field's position and
+    ''' size, so the four position/size ValueChanged handlers skip waardes; otherwise setting Top
+    ''' alone would make waardes write the editors' width and height, still those of the previously
+    ''' shown field, onto the newly selected label.
     ''' </summary>
     Dim reageer As String = "1"
 
@@ -88,6 +88,7 @@ Public Class Form5
                     ' its background.
                     Form6.Width = S.Width + 6
                     Form6.Height = S.Height + 28
+                    If Form6.BackgroundImage IsNot Nothing Then Form6.BackgroundImage.Dispose()
                     Form6.BackgroundImage = Afb
                     System.Threading.Thread.Sleep(250)
                     ' Lowering a NumericUpDown Maximum below its Value pulls the Value down to the
@@ -95,10 +96,11 @@ Public Class Form5
                     ' label.
                     NumericUpDown1.Maximum = S.Width
                     NumericUpDown2.Maximum = S.Height
-                    ' The size maxima are what remains after the current offset: for a 256-pixel
-                    ' bitmap with an offset of 10 the limit is 246.
-                    NumericUpDown3.Maximum = S.Width - NumericUpDown1.Value
-                    NumericUpDown4.Maximum = S.Height - NumericUpDown2.Value
+                    ' The size maxima are what remains after the current offset, the width after
+                    ' the left and the height after the top: for a 256-pixel bitmap with an
+                    ' offset of 10 the limit is 246.
+                    NumericUpDown3.Maximum = S.Width - NumericUpDown2.Value
+                    NumericUpDown4.Maximum = S.Height - NumericUpDown1.Value
                     'Centreren
                     Scherm_HoogteBreedte = Screen.PrimaryScreen.Bounds
                     Y_Screen = Scherm_HoogteBreedte.Width
@@ -157,6 +159,7 @@ Public Class Form5
                 Else
                     ' A rejected size leaves TextBox1 and Form6 as they were, yet the line after
                     ' still marks the form unsaved.
+                    Afb.Dispose()
                     MessageBox.Show(Taal.formaat)
                 End If
                 opgeslagen = "0"
@@ -273,11 +276,16 @@ Public Class Form5
 
             End If
 
-            ' NumericUpDown1 drives Top and NumericUpDown2 drives Left, matching waardes.
+            ' NumericUpDown1 drives Top and NumericUpDown2 drives Left, matching waardes. As in
+            ' SetData, reageer is "0" meanwhile, so the selected label keeps its own values.
+            reageer = "0"
             NumericUpDown1.Value = Form6.LBL(index).Top
             NumericUpDown2.Value = Form6.LBL(index).Left
+            NumericUpDown3.Maximum = NumericUpDown2.Maximum - NumericUpDown2.Value
+            NumericUpDown4.Maximum = NumericUpDown1.Maximum - NumericUpDown1.Value
             NumericUpDown3.Value = Form6.LBL(index).Width
             NumericUpDown4.Value = Form6.LBL(index).Height
+            reageer = "1"
 
             Label11.BackColor = Form6.LBL(index).ForeColor
             ColorDialog1.Color = Form6.LBL(index).ForeColor
@@ -290,7 +298,7 @@ Public Class Form5
                 Label30.Text = Taal.transparant
                 CheckBox2.Checked = True
             Else
-                ColorDialog1.Color = Form6.LBL(index).BackColor
+                ColorDialog3.Color = Form6.LBL(index).BackColor
                 Label30.BackColor = Form6.LBL(index).BackColor
                 Label30.Text = ""
                 CheckBox2.Checked = False
@@ -727,14 +735,16 @@ Public Class Form5
             texten(i) = Form6.texten(i).Replace(vbNewLine, "†")
         Next
 
-        ' Checks run in order and stop at the first failure: empty name, empty author, then an ACE
-        ' path that is empty or does not end in ".ace" in any case.
+        ' Checks run in order and stop at the first failure: empty name, empty author, an ACE
+        ' path that is empty or does not end in ".ace" in any case, then no bitmap chosen.
         If TextBox4.Text = "" Then
             MessageBox.Show(Taal.naam)
         ElseIf TextBox5.Text = "" Then
             MessageBox.Show(Taal.auteur)
         ElseIf TextBox6.Text = "" Or Not Microsoft.VisualBasic.Right(TextBox6.Text, 4).ToLower = ".ace" Then
             MessageBox.Show(Taal.locatie)
+        ElseIf TextBox1.Text = "" Then
+            MessageBox.Show(Taal.ongeldig)
         Else
 
             If Not TextBox11.Text = "" Then 'linkje ingevuld
@@ -1192,6 +1202,8 @@ Public Class Form5
 
                 Dim gr As Graphics = Graphics.FromImage(newImg)
                 gr.DrawImage(usrImage, 0, 0, newImg.Width + 1, newImg.Height + 1)
+                gr.Dispose()
+                usrImage.Dispose()
                 PictureBox1.Image = newImg
 
                 TextBox12.Text = OpenFileDialog1.FileName

@@ -77,6 +77,8 @@ Class Form6
 
         fGraphics.ReleaseHdc(dc2)
         fMemoryGraphics.ReleaseHdc(dc1)
+        fGraphics.Dispose()
+        fMemoryGraphics.Dispose()
         Return fBmp
     End Function
 
@@ -86,24 +88,24 @@ Class Form6
         Timer1.Stop()
         Timer1.Interval = 1000
         ' The timer is stopped first, so each start captures the window once.
-        MaakAce(Me, bestandsnaam)
+        Dim gemaakt As Boolean = MaakAce(Me, bestandsnaam)
         ' Only the borders of labels 0 to 3 are set back here.
         For i As Integer = 0 To 3
             Form6.LBL(i).BorderStyle = BorderStyle.FixedSingle
         Next
-        ' Control returns to the main window, which shows the completion text before this form
-        ' closes.
+        ' Control returns to the main window, which shows the completion text, when the .ace
+        ' was made, before this form closes.
         Form1.Enabled = True
         Form1.BringToFront()
-        Form1.Label6.Text = Taal.aangemaakt
+        If gemaakt Then Form1.Label6.Text = Taal.aangemaakt
         Me.Close()
     End Sub
 
     ''' <summary>
     ''' Captures the window, has AceIt convert the capture and moves the .ace to bestandsnaam in the
-    ''' MSTS folder. Form2 makes the GTW sign through this too.
+    ''' MSTS folder. Form2 makes the GTW sign through this too. True when the .ace was moved there.
     ''' </summary>
-    Friend Shared Sub MaakAce(ByVal venster As Form, ByVal bestandsnaam As String)
+    Friend Shared Function MaakAce(ByVal venster As Form, ByVal bestandsnaam As String) As Boolean
         Dim img As Bitmap = (GetFormImage(venster))
         img.Save((templocation + "\bestemming.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
         venster.Visible = False
@@ -116,14 +118,22 @@ Class Form6
         Dim file As String = arr(arr.GetUpperBound(0))
         Dim killdir As String = Form1.TextBox4.Text
         Dim checkRoute As String = 0
+        Dim gemaakt As Boolean = False
         Dim p1 As New ProcessStartInfo()
         p1.FileName = Form1.TextBox3.Text + "\aceit.exe"
         ' The input and output paths are each wrapped in quotes so that paths with spaces survive.
         p1.Arguments = """" + templocation + "\bestemming.bmp"" """ + templocation + "\" + file + """ /quiet "
-        Process.Start(p1)
+        Try
+            Process.Start(p1)
+        Catch ex As Exception
+            ' Without AceIt there is nothing to wait for.
+            MessageBox.Show(Taal.aceit1)
+            checkRoute = 20
+        End Try
         Threading.Thread.Sleep(250)
         ' The loop checks for the output every 250 ms up to 20 times, about five seconds after the
-        ' first wait. If the file never appears, the loop ends without a message.
+        ' first wait. If the file never appears, the loop ends without a message and without the
+        ' .ace.
         Do While checkRoute < 20
             If IO.File.Exists(templocation + "\" + file) Then
                 Try
@@ -136,6 +146,7 @@ Class Form6
                     ' The target path joins the two strings without adding a separator.
                     My.Computer.FileSystem.MoveFile(templocation + "\" + file, killdir + bestandsnaam)
                     checkRoute = 20
+                    gemaakt = True
                     Form1.Timer1.Stop()
                     Form1.Timer1.Start()
                 Catch ex As Exception
@@ -150,5 +161,6 @@ Class Form6
         Loop
         'Delete the temp file.
         My.Computer.FileSystem.DeleteFile(templocation + "\bestemming.bmp")
-    End Sub
+        Return gemaakt
+    End Function
 End Class

@@ -523,6 +523,7 @@ Module Taal
         Form1.Label41.Text = "Picture: Kees Smit"
         Form1.Label42.Text = "Desing: Piet Bakker"
         Form1.Label43.Text = "Author: Jan Visser"
+        Form1.Label44.Text = "This program is freeware." & vbNewLine & "To offer this program as Share- or Payware, is strictly prohibited!" & vbNewLine & "This program may be distributed, only with the author's permission!"
         Form1.Label45.Text = "(c) Railsite.example 2010"
         Form1.Label46.Text = "Destination"
         Form1.Label47.Text = "Deselect items you want to remove and click on Update to remove items!"
@@ -559,7 +560,7 @@ Module Taal
         Form1.TabPage5.Text = "Train Number"
         Form1.TabPage6.Text = "Destination"
         Form1.TabPage7.Text = "Destinations: Overview"
-        Form1.TabPage8.Text = "Destination"
+        Form1.TabPage8.Text = "Train Number"
         Form1.TabPage9.Text = "Settings"
         ' Holds the translation notice that the Dutch function blanks out. German writes its own
         ' notice to the same label.
@@ -809,6 +810,7 @@ Module Taal
         Form1.Label41.Text = "Bild: Kees Smit"
         Form1.Label42.Text = "Desing: Piet Bakker"
         Form1.Label43.Text = "Autor: Jan Visser"
+        Form1.Label44.Text = "Dieses Programm wird als Freeware angeboten." & vbNewLine & "Dieses Programm als share- of payware anzubieten ist strengstens untersagt." & vbNewLine & "Dieses Programm kann nur mit vorheriger Genehmigung angeboten werden! "
         Form1.Label45.Text = "(c) Railsite.example 2010"
         Form1.Label46.Text = "Ziel"
         Form1.Label47.Text = "Deaktivieren Sie die Artikel die Sie löschen möchten und klicken Sie auf Update um Elemente zu löschen!"

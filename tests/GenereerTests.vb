@@ -34,7 +34,12 @@ Public Class GenereerTests
     End Sub
 
     <Fact>
-    Public Sub Genereer_ZonderAceIt_MeldtHetEnLaatHetVensterBruikbaar()
+    Public Sub Genereer_ZonderAceItOfZijnAce_MeldtGeenSuccesEnLaatHetVensterBruikbaar()
+        ' A converter that ends without writing the .ace.
+        Dim omvormer As String = Path.Combine(Map, "omvormer")
+        Directory.CreateDirectory(omvormer)
+        File.WriteAllText(Path.Combine(omvormer, "aceit.exe"), "#!/bin/sh" & vbLf)
+        Process.Start("chmod", "+x """ & Path.Combine(omvormer, "aceit.exe") & """").WaitForExit()
         Ui.Run(Sub()
                    Dim f As Form1 = Start()
                    f.TextBox3.Text = Map
@@ -42,6 +47,10 @@ Public Class GenereerTests
                    Ui.Wacht(Function() Ui.Meldingen.Count > 0, 3000)
                    Assert.Equal({Taal.aceit1}, Ui.Meldingen)
                    Assert.True(f.Enabled)
+                   f.TextBox3.Text = omvormer
+                   Ui.Klik(f.Button1)
+                   Assert.True(Ui.Wacht(Function() f.Enabled))
+                   Assert.NotEqual(Taal.aangemaakt, f.Label6.Text)
                End Sub)
     End Sub
 

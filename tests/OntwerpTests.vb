@@ -87,6 +87,23 @@ Public Class OntwerpTests
                    Assert.False(f.Enabled)
                    Assert.True(Editor.Visible AndAlso Beeld.Visible)
                    Assert.Equal(New Size(256, 256), Beeld.BackgroundImage.Size)
+                   Assert.True(Ui.Wacht(Function() Beeld.lettergrootte(0) = 12, 2000))
+                   Dim veld As Func(Of Integer, Integer()) = Function(i) {Global.Bestemming_GTW.Form6.LBL(i).Top, Global.Bestemming_GTW.Form6.LBL(i).Left, Global.Bestemming_GTW.Form6.LBL(i).Width, Global.Bestemming_GTW.Form6.LBL(i).Height}
+                   ' A new bitmap: the width keeps to the room right of the field, the height to the room below it.
+                   Editor.NumericUpDown1.Value = 100
+                   Ui.KiesBestand(Editor.OpenFileDialog1, bitmap)
+                   Ui.Klik(Editor.Button1)
+                   Assert.Equal({100, 10, 241, 50}, veld(0))
+                   Assert.Equal({246D, 156D}, {Editor.NumericUpDown3.Maximum, Editor.NumericUpDown4.Maximum})
+                   ' Fewer fields move the selection from the second field to the first, which keeps its place.
+                   Editor.NumericUpDown6.Value = 2
+                   Editor.NumericUpDown7.Value = 2
+                   Editor.SetData()
+                   Editor.NumericUpDown2.Value = 100
+                   Editor.NumericUpDown3.Value = 120
+                   Editor.NumericUpDown4.Value = 30
+                   Editor.NumericUpDown6.Value = 1
+                   Assert.Equal({100, 10, 241, 50}, veld(0))
                End Sub)
     End Sub
 
@@ -142,6 +159,24 @@ Public Class OntwerpTests
                    Assert.True(Ui.Wacht(Function() f.Label6.Text = Taal.aangemaakt))
                    Assert.Equal(bord, GenereerTests.AceMaat(ace))
                    Assert.True(f.Enabled)
+                   ' Without AceIt the design is not made and the window comes back.
+                   f.TextBox3.Text = Map
+                   Ui.Klik(f.Button1)
+                   Assert.True(Ui.Wacht(Function() f.Enabled))
+                   Assert.Equal({Taal.aceit1}, Ui.Meldingen)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub KiezenMetAlleenNummer_ZetDeWisknopOpDeRegelVanHetNummer()
+        Ui.Run(Sub()
+                   File.WriteAllText(Path.Combine(PlugIns, "Testontwerp.best"), Hoofd.EncryptString("Savedversion3‡Tester‡0‡‡\trains\trainset\GTW_Arriva\ontwerp.ace‡Utrecht‡Utrecht‡‡‡1234‡True‡Trein $nr‡"))
+                   Dim f As Form1 = Start()
+                   f.ComboBox1.SelectedItem = "Testontwerp"
+                   Assert.Equal({162, 160, 188}, {f.TextBox15.Top, f.Button38.Top, f.Button27.Top})
+                   Ui.Klik(f.RadioButton3)
+                   Ui.Klik(f.RadioButton10)
+                   Assert.Equal({162, 160, 188}, {f.TextBox15.Top, f.Button38.Top, f.Button27.Top})
                End Sub)
     End Sub
 
@@ -171,8 +206,14 @@ Public Class OntwerpTests
                    Ui.KiesBestand(Editor.OpenFileDialog1, bitmap)
                    Ui.Klik(f.Button33)
                    Ui.Klik(Editor.Button7)
-                   Assert.Equal({Taal.nieuw, Taal.formaat, Taal.naam}, Ui.Meldingen)
+                   ' With name, author and .ace path but no bitmap nothing is written.
+                   Editor.TextBox4.Text = "Testontwerp"
+                   Editor.TextBox5.Text = "Tester"
+                   Editor.TextBox6.Text = "\trains\trainset\GTW_Arriva\ontwerp.ace"
+                   Ui.Klik(Editor.Button7)
+                   Assert.Equal({Taal.nieuw, Taal.formaat, Taal.naam, Taal.ongeldig}, Ui.Meldingen)
                    Assert.Equal("", Editor.TextBox1.Text)
+                   Assert.False(File.Exists(Path.Combine(PlugIns, "Testontwerp.best")))
                End Sub)
     End Sub
 

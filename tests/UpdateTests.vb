@@ -11,10 +11,10 @@ Public Class UpdateTests
         If Not File.ReadAllText("/etc/hosts").Contains("downloads.example") Then File.AppendAllText("/etc/hosts", "127.0.0.1 downloads.example" & vbLf)
     End Sub
 
-    ''' <summary>Starts the update server stand-in as downloads.example on 127.0.0.1:80.</summary>
-    Private Sub StartServer()
+    ''' <summary>Starts the update server stand-in, or a copy of it in map, as downloads.example on 127.0.0.1:80.</summary>
+    Private Sub StartServer(Optional ByVal map As String = Nothing)
         Hosts()
-        server = Process.Start(New ProcessStartInfo("python3", "-m http.server 80 --bind 127.0.0.1 --directory """ & bron & """") With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
+        server = Process.Start(New ProcessStartInfo("python3", "-m http.server 80 --bind 127.0.0.1 --directory """ & If(map, bron) & """") With {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True})
         Dim eind As Date = Date.Now.AddSeconds(10)
         Do
             Try
@@ -54,7 +54,7 @@ Public Class UpdateTests
             Assert.Equal(File.ReadAllText(Path.Combine(bron, naam)), File.ReadAllText(Path.Combine(Map, naam)))
         Next
         Assert.False(File.Exists(Path.Combine(Map, "..", "buiten.txt")))
-        Assert.Equal({"@echo off", "dir """ & Map & """", "del ""Bestemming GTW.exe""", "rename ""Bestemming GTW.new"" ""Bestemming GTW.exe""", "START ""Bestemming GTW"" ""Bestemming GTW.exe""", "exit"}, File.ReadAllLines(Path.Combine(Map, "update.bat")))
+        Assert.Equal({"@echo off", "cd /d """ & Map & """", "del ""Bestemming GTW.exe""", "rename ""Bestemming GTW.new"" ""Bestemming GTW.exe""", "START ""Bestemming GTW"" ""Bestemming GTW.exe""", "exit"}, File.ReadAllLines(Path.Combine(Map, "update.bat")))
     End Sub
 
     <Fact>
@@ -67,8 +67,33 @@ Public Class UpdateTests
                    Assert.Equal(Taal.geenupdate, f.Label6.Text)
                    Assert.Empty(f.ListBox7.Items)
                    Assert.True(f.Enabled)
+                   ' Versions compare part by part: 10.0 is newer than the server's 2.0.
+                   f.Label54.Text = "10.0"
+                   Ui.Klik(f.Button29)
+                   Assert.Equal(Taal.geenupdate, f.Label6.Text)
+                   Assert.Empty(f.ListBox7.Items)
                End Sub)
         Assert.False(File.Exists(Path.Combine(Map, "Bestemming GTW.new")))
+    End Sub
+
+    <Fact>
+    Public Sub MisluktDownload_StoptVoorUpdateBat()
+        ' A server whose first file of the update is missing.
+        Dim kopie As String = Path.Combine(Path.GetTempPath(), "updateserver")
+        Directory.CreateDirectory(kopie)
+        For Each bestand As String In Directory.GetFiles(bron)
+            If Path.GetFileName(bestand) <> "Bestemming GTW.new" Then File.Copy(bestand, Path.Combine(kopie, Path.GetFileName(bestand)), True)
+        Next
+        StartServer(kopie)
+        Ui.Run(Sub()
+                   Dim f As Form1 = Start()
+                   f.Label54.Text = "1.9"
+                   Ui.Klik(f.Button29)
+                   Assert.True(Ui.Wacht(Function() Ui.Meldingen.Count > 0))
+                   Assert.Equal({Taal.foutdown}, Ui.Meldingen)
+                   Assert.True(f.Enabled)
+               End Sub)
+        Assert.False(File.Exists(Path.Combine(Map, "update.bat")))
     End Sub
 
     <Fact>
