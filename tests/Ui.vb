@@ -73,6 +73,8 @@ Public NotInheritable Class Ui
 
     ''' <summary>Answers the next modal dialog as the user does: in the file dialog, types the file's name and presses Open.</summary>
     Public Shared Sub KiesBestand(ByVal bestandskeuze As FileDialog, ByVal pad As String)
+        ' Mono's file dialog opens in its last folder, else on the desktop, and stops at Open with a message when that folder is missing.
+        Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Dialoog = Sub(venster)
                       CType(Veld(bestandskeuze, "fileNameComboBox"), ComboBox).Text = pad
                       Klik(CType(Veld(bestandskeuze, "openSaveButton"), Button))
