@@ -269,7 +269,7 @@ Partial Public Class Form1
         Dim writing As Long = e.BytesReceived
         Dim percentage As Integer = e.ProgressPercentage
         Form4.ProgressBar1.Value = percentage
-        Form4.Label1.Text = Taal.download(0) & (CDbl(counter) + 1) & Taal.download(1) & ListBox7.Items.Count & ": " & ListView1.SelectedItems.Item(0).Text
+        Form4.Label1.Text = Taal.download(0) & (counter + 1) & Taal.download(1) & ListBox7.Items.Count & ": " & ListView1.SelectedItems.Item(0).Text
         ' Byte counts are divided by 1024 and rounded for display. For example, 153600 received
         ' bytes of 307200 shows as 150 of 300 kB.
         Form4.Label2.Text = Math.Round(writing / 1024) & Taal.download(2) & Math.Round(reading / 1024) & " kB"

@@ -8,7 +8,7 @@ Imports System.IO
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim counter As String
+    Dim counter As Integer
     Dim EmbedFonts As Drawing.Text.PrivateFontCollection
     Dim wc As New WebClient
     Dim locatie As String = Application.StartupPath
@@ -30,7 +30,6 @@ Partial Public Class Form1
     Private Function Genereer()
         If Not RadioButton10.Checked Then
             If Not Form7.CheckBox3.Checked Then Me.Enabled = False
-            Dim ffam As Drawing.Text.PrivateFontCollection = EmbedFonts
             If (File.Exists(TextBox3.Text & "\aceit.exe")) Then
                 Form2.Visible = False
                 Form2.Label1.BackColor = Drawing.Color.Transparent
@@ -45,14 +44,14 @@ Partial Public Class Form1
                 Form2.Show()
 
                 If Len(TextBox1.Text) > 12 Then
-                    Dim likewil As New Drawing.Font(ffam.Families(1), 27.75, FontStyle.Regular)
-                    Form2.Label1.Font = likewil
+                    Dim voorkantlettertype As New Drawing.Font(EmbedFonts.Families(1), 27.75, FontStyle.Regular)
+                    Form2.Label1.Font = voorkantlettertype
                 Else
-                    Dim likewil As New Drawing.Font(ffam.Families(1), 38.25, FontStyle.Regular)
-                    Form2.Label1.Font = likewil
+                    Dim voorkantlettertype As New Drawing.Font(EmbedFonts.Families(1), 38.25, FontStyle.Regular)
+                    Form2.Label1.Font = voorkantlettertype
                 End If
-                Dim likewil2 As New Drawing.Font(ffam.Families(0), 24.75, FontStyle.Regular)
-                Form2.Label2.Font = likewil2
+                Dim zijkantlettertype As New Drawing.Font(EmbedFonts.Families(0), 24.75, FontStyle.Regular)
+                Form2.Label2.Font = zijkantlettertype
                 Form2.Timer1.Start()
             Else
                 MessageBox.Show(Taal.aceit1)
@@ -67,22 +66,17 @@ Partial Public Class Form1
                     MyStream1.Close()
                     MyStream1.Dispose()
                     RichTextBox3.Text = DecryptString(RichTextBox3.Text)
-                    Dim Strings As String() = RichTextBox3.Text.Split(New Char() {"‡"c})
-                    If Strings(0) = "Savedversion3" Then
-                        Dim locatie As String = OpenFileDialog2.FileName
-                        locatie = locatie.Substring(locatie.LastIndexOf("\"c) + 1)
-                        Dim Strings2 As String() = locatie.Split(New Char() {"."c})
+                    Dim velden As String() = RichTextBox3.Text.Split(New Char() {"‡"c})
+                    If velden(0) = "Savedversion3" Then
                         Try
 
                             Dim MyStream As New FileStream(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem & ".afb", FileMode.Open, FileAccess.Read)
                             Dim pic As Image = Image.FromStream(MyStream)
-                            Dim pic2 As Bitmap = New Bitmap(pic)
-                            Dim Grootte As Size = New Size
+                            Dim achtergrond As Bitmap = New Bitmap(pic)
+                            Dim Grootte As Size = achtergrond.Size
                             MyStream.Dispose()
                             pic.Dispose()
 
-
-                            Grootte = pic2.Size
 
                             If Grootte.Height = Grootte.Width And (Grootte.Width = 64 Or Grootte.Width = 128 Or Grootte.Width = 256 Or Grootte.Width = 512 Or Grootte.Width = 1024) Then
 
@@ -93,42 +87,40 @@ Partial Public Class Form1
                                 Form6.Location = New Point(0, 0)
                                 Form6.Width = Grootte.Width + 6
                                 Form6.Height = Grootte.Height + 28
-                                Form6.BackgroundImage = pic2
+                                Form6.BackgroundImage = achtergrond
                                 Thread.Sleep(100)
 
                                 For i = 0 To 14
-                                    Form6.bestandsnaam = Strings(4)
-                                    Form6.LBL(i).Visible = Strings(10 + i * 23)
-                                    Form6.texten(i) = Strings(11 + i * 23).ToString.Replace("†", vbNewLine)
-                                    Form6.LBL(i).Left = Strings(12 + i * 23)
-                                    Form6.LBL(i).Top = Strings(13 + i * 23)
-                                    Form6.LBL(i).Width = Strings(14 + i * 23)
-                                    Form6.LBL(i).Height = Strings(15 + i * 23)
-                                    Dim lfont As String = Strings(16 + i * 23)
-                                    Dim lettermaat As Integer = Strings(17 + i * 23)
+                                    Form6.bestandsnaam = velden(4)
+                                    Form6.LBL(i).Visible = velden(10 + i * 23)
+                                    Form6.texten(i) = velden(11 + i * 23).Replace("†", vbNewLine)
+                                    Form6.LBL(i).Left = velden(12 + i * 23)
+                                    Form6.LBL(i).Top = velden(13 + i * 23)
+                                    Form6.LBL(i).Width = velden(14 + i * 23)
+                                    Form6.LBL(i).Height = velden(15 + i * 23)
+                                    Dim lfont As String = velden(16 + i * 23)
+                                    Dim lettermaat As Integer = velden(17 + i * 23)
                                     Form6.lettergrootte(i) = lettermaat
                                     If lfont = "LCD" Then
-                                        Dim lcdfamily As New Drawing.Text.PrivateFontCollection
                                         Dim lettertypen As String() = {"24 LED.ttf", "24 LED Bright.ttf"}
-                                        lcdfamily = GetFont(lettertypen)
+                                        Dim lcdfamily As Drawing.Text.PrivateFontCollection = GetFont(lettertypen)
                                         Dim lcdfont As New Font(lcdfamily.Families(0), lettermaat, FontStyle.Regular)
                                         Form6.LBL(i).Font = lcdfont
                                         Form6.helder(i) = "0"
 
                                     ElseIf lfont = "LCD Helder" Then
-                                        Dim lcdfamily As New Drawing.Text.PrivateFontCollection
                                         Dim lettertypen As String() = {"24 LED.ttf", "24 LED Bright.ttf"}
-                                        lcdfamily = GetFont(lettertypen)
+                                        Dim lcdfamily As Drawing.Text.PrivateFontCollection = GetFont(lettertypen)
                                         Dim lcdfont As New Font(lcdfamily.Families(1), lettermaat, FontStyle.Regular)
                                         Form6.LBL(i).Font = lcdfont
                                         Form6.helder(i) = "1"
 
                                     Else
                                         Dim stijl As FontStyle
-                                        If CBool(Strings(18 + i * 23)) Then stijl += 1
-                                        If CBool(Strings(19 + i * 23)) Then stijl += 2
-                                        If CBool(Strings(20 + i * 23)) Then stijl += 4
-                                        If CBool(Strings(21 + i * 23)) Then stijl += 8
+                                        If CBool(velden(18 + i * 23)) Then stijl += FontStyle.Bold
+                                        If CBool(velden(19 + i * 23)) Then stijl += FontStyle.Italic
+                                        If CBool(velden(20 + i * 23)) Then stijl += FontStyle.Underline
+                                        If CBool(velden(21 + i * 23)) Then stijl += FontStyle.Strikeout
                                         Try
                                             Dim newfont As New Font(lfont, lettermaat, stijl)
                                             Form6.LBL(i).Font = newfont
@@ -139,25 +131,21 @@ Partial Public Class Form1
                                         End Try
                                         Form6.helder(i) = "2"
                                     End If
-                                    If Strings(22 + i * 23) = "" Then Strings(22 + i * 23) = 0
-                                    Form6.vanaf(i) = Convert.ToInt32(Strings(22 + i * 23))
-                                    If Strings(23 + i * 23) = "" Then Strings(23 + i * 23) = 0
-                                    Form6.verander(i) = Convert.ToInt32(Strings(23 + i * 23))
-                                    Form6.LBL(i).ForeColor = Drawing.Color.FromArgb(Strings(24 + i * 23), Strings(25 + i * 23), Strings(26 + i * 23))
-                                    If Strings(27 + i * 23) = "Trans" Then
+                                    If velden(22 + i * 23) = "" Then velden(22 + i * 23) = 0
+                                    Form6.vanaf(i) = Convert.ToInt32(velden(22 + i * 23))
+                                    If velden(23 + i * 23) = "" Then velden(23 + i * 23) = 0
+                                    Form6.verander(i) = Convert.ToInt32(velden(23 + i * 23))
+                                    Form6.LBL(i).ForeColor = Drawing.Color.FromArgb(velden(24 + i * 23), velden(25 + i * 23), velden(26 + i * 23))
+                                    If velden(27 + i * 23) = "Trans" Then
                                         Form6.LBL(i).BackColor = System.Drawing.Color.Transparent
                                     Else
-                                        Dim achtergrondkleur As Drawing.Color = Drawing.Color.FromArgb(Strings(28 + i * 23), Strings(29 + i * 23), Strings(30 + i * 23))
+                                        Dim achtergrondkleur As Drawing.Color = Drawing.Color.FromArgb(velden(28 + i * 23), velden(29 + i * 23), velden(30 + i * 23))
                                         Form6.LBL(i).BackColor = achtergrondkleur
                                     End If
 
-                                    Form6.LBL(i).TextAlign = Strings(31 + i * 23)
-                                    Form6.rand(i) = Strings(32 + i * 23)
+                                    Form6.LBL(i).TextAlign = velden(31 + i * 23)
+                                    Form6.rand(i) = velden(32 + i * 23)
                                     Thread.Sleep(10)
-                                Next
-                                Dim zichtbaarL As Int16 = 0
-                                For i = 0 To 14
-                                    If Form6.LBL(i).Visible = True Then zichtbaarL += 1
                                 Next
                                 For i = 0 To 14
                                     Dim gebruikt As String = Form6.texten(i)
@@ -176,26 +164,26 @@ Partial Public Class Form1
 
                                     If gebruikt.Length > Form6.vanaf(i) Then
                                         If Form6.helder(i) = "0" Then
-                                            Dim lcdhelder As Int32
-                                            If Form6.lettergrootte(i) - Form6.verander(i) < 1 Then lcdhelder = 1 Else lcdhelder = Form6.lettergrootte(i) - Form6.verander(i)
-                                            Dim lcdfont As New Font(EmbedFonts.Families(0), lcdhelder, FontStyle.Regular)
+                                            Dim groot_verander As Int32
+                                            If Form6.lettergrootte(i) - Form6.verander(i) < 1 Then groot_verander = 1 Else groot_verander = Form6.lettergrootte(i) - Form6.verander(i)
+                                            Dim lcdfont As New Font(EmbedFonts.Families(0), groot_verander, FontStyle.Regular)
                                             Form6.LBL(i).Font = lcdfont
                                         ElseIf Form6.helder(i) = "1" Then
-                                            Dim lcdhelder As Int32
-                                            If Form6.lettergrootte(i) - Form6.verander(i) < 1 Then lcdhelder = 1 Else lcdhelder = Form6.lettergrootte(i) - Form6.verander(i)
-                                            Dim lcdfont As New Font(EmbedFonts.Families(1), lcdhelder, FontStyle.Regular)
+                                            Dim groot_verander As Int32
+                                            If Form6.lettergrootte(i) - Form6.verander(i) < 1 Then groot_verander = 1 Else groot_verander = Form6.lettergrootte(i) - Form6.verander(i)
+                                            Dim lcdfont As New Font(EmbedFonts.Families(1), groot_verander, FontStyle.Regular)
                                             Form6.LBL(i).Font = lcdfont
                                         Else
                                             Dim letterstijl As FontStyle
-                                            If Form6.LBL(i).Font.Bold = "true" Then letterstijl += 1
-                                            If Form6.LBL(i).Font.Italic = "true" Then letterstijl += 2
-                                            If Form6.LBL(i).Font.Underline = "true" Then letterstijl += 4
-                                            If Form6.LBL(i).Font.Strikeout = "true" Then letterstijl += 8
+                                            If Form6.LBL(i).Font.Bold Then letterstijl += FontStyle.Bold
+                                            If Form6.LBL(i).Font.Italic Then letterstijl += FontStyle.Italic
+                                            If Form6.LBL(i).Font.Underline Then letterstijl += FontStyle.Underline
+                                            If Form6.LBL(i).Font.Strikeout Then letterstijl += FontStyle.Strikeout
                                             Dim fontname As String = Form6.LBL(i).Font.Name
-                                            Dim lcdhelder As Int32
-                                            If Form6.lettergrootte(i) - Form6.verander(i) < 1 Then lcdhelder = 1 Else lcdhelder = Form6.lettergrootte(i) - Form6.verander(i)
-                                            Dim lcdfont As New Font(fontname, lcdhelder, letterstijl)
-                                            Form6.LBL(i).Font = lcdfont
+                                            Dim groot_verander As Int32
+                                            If Form6.lettergrootte(i) - Form6.verander(i) < 1 Then groot_verander = 1 Else groot_verander = Form6.lettergrootte(i) - Form6.verander(i)
+                                            Dim newfont As New Font(fontname, groot_verander, letterstijl)
+                                            Form6.LBL(i).Font = newfont
 
                                         End If
                                     Else
@@ -207,13 +195,13 @@ Partial Public Class Form1
                                             Form6.LBL(i).Font = lcdfont
                                         Else
                                             Dim letterstijl As FontStyle
-                                            If Form6.LBL(i).Font.Bold = "true" Then letterstijl += 1
-                                            If Form6.LBL(i).Font.Italic = "true" Then letterstijl += 2
-                                            If Form6.LBL(i).Font.Underline = "true" Then letterstijl += 4
-                                            If Form6.LBL(i).Font.Strikeout = "true" Then letterstijl += 8
+                                            If Form6.LBL(i).Font.Bold Then letterstijl += FontStyle.Bold
+                                            If Form6.LBL(i).Font.Italic Then letterstijl += FontStyle.Italic
+                                            If Form6.LBL(i).Font.Underline Then letterstijl += FontStyle.Underline
+                                            If Form6.LBL(i).Font.Strikeout Then letterstijl += FontStyle.Strikeout
                                             Dim fontname As String = Form6.LBL(i).Font.Name
-                                            Dim lcdfont As New Font(fontname, Form6.lettergrootte(i), letterstijl)
-                                            Form6.LBL(i).Font = lcdfont
+                                            Dim newfont As New Font(fontname, Form6.lettergrootte(i), letterstijl)
+                                            Form6.LBL(i).Font = newfont
 
                                         End If
                                     End If
