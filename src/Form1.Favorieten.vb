@@ -62,19 +62,19 @@ Partial Public Class Form1
     ''' and C are written back.
     ''' </summary>
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
-        Dim regelsgeweten() As String
+        Dim velden() As String
         Dim rijen As Integer
 
-        Dim datei As String = Application.StartupPath & "\" & "bestemmingen.txt"
-        RichTextBox1.Text = GetFileContents(datei.ToString, "")
+        Dim bestand As String = Application.StartupPath & "\" & "bestemmingen.txt"
+        RichTextBox1.Text = GetFileContents(bestand, "")
         Dim writer As StreamWriter
         ' Either branch leaves the file empty before writing. The second branch also creates the
         ' file when it is missing and reports that on the status label.
-        If File.Exists(datei) Then
-            writer = New StreamWriter(datei)
+        If File.Exists(bestand) Then
+            writer = New StreamWriter(bestand)
         Else
-            Dim writer2 As New FileStream(datei, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
-            writer = New StreamWriter(writer2)
+            Dim fs As New FileStream(bestand, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
+            writer = New StreamWriter(fs)
             Label6.Text = Taal.databest
             Timer1.Stop()
             Timer1.Start()
@@ -91,14 +91,14 @@ Partial Public Class Form1
         ' field, the destination, becomes the row text; every row is added already checked.
         CheckedListBox1.Items.Clear()
         RichTextBox1.Text = ""
-        RichTextBox1.Text = GetFileContents(datei, "")
-        If File.Exists(datei) Then
+        RichTextBox1.Text = GetFileContents(bestand, "")
+        If File.Exists(bestand) Then
             Try
-                Dim reader As StreamReader = New StreamReader(datei)
+                Dim reader As StreamReader = New StreamReader(bestand)
                 Do While reader.Peek <> -1
                     Dim regel As String = reader.ReadLine()
-                    regelsgeweten = regel.Split("‡")
-                    CheckedListBox1.Items.Add(regelsgeweten(0), True)
+                    velden = regel.Split("‡")
+                    CheckedListBox1.Items.Add(velden(0), True)
                 Loop
 
                 reader.Close()
@@ -122,9 +122,9 @@ Partial Public Class Form1
     ''' not exist, so the file must already be there.
     ''' </summary>
     Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
-        Dim regelsgeweten() As String
-        Dim datein As String = Application.StartupPath & "\" & "bestemmingen.txt"
-        Dim lines As New List(Of String)(File.ReadAllLines(datein))
+        Dim velden() As String
+        Dim bestand As String = Application.StartupPath & "\" & "bestemmingen.txt"
+        Dim lines As New List(Of String)(File.ReadAllLines(bestand))
         ' A record has two fields when the three extra boxes are empty, and five otherwise, in the
         ' order TextBox11, 12, 16, 17, 18. For example, destination A with via B and only a number
         ' N is stored as "A‡B‡‡‡N".
@@ -133,20 +133,20 @@ Partial Public Class Form1
         Else
             lines.Add(TextBox11.Text & "‡" & TextBox12.Text & "‡" & TextBox16.Text & "‡" & TextBox17.Text & "‡" & TextBox18.Text)
         End If
-        File.WriteAllLines(datein, lines.ToArray)
+        File.WriteAllLines(bestand, lines.ToArray)
         Label6.Text = Taal.bestisopg
         Timer1.Stop()
         Timer1.Start()
         CheckedListBox1.Items.Clear()
         RichTextBox1.Text = ""
-        RichTextBox1.Text = GetFileContents(datein, "")
-        If File.Exists(datein) Then
+        RichTextBox1.Text = GetFileContents(bestand, "")
+        If File.Exists(bestand) Then
             Try
-                Dim reader As StreamReader = New StreamReader(datein)
+                Dim reader As StreamReader = New StreamReader(bestand)
                 Do While reader.Peek <> -1
                     Dim regel As String = reader.ReadLine()
-                    regelsgeweten = regel.Split("‡")
-                    CheckedListBox1.Items.Add(regelsgeweten(0), True)
+                    velden = regel.Split("‡")
+                    CheckedListBox1.Items.Add(velden(0), True)
                 Loop
 
                 reader.Close()
@@ -167,35 +167,35 @@ Partial Public Class Form1
     ''' two empty fields, which clears every box.
     ''' </summary>
     Private Sub CheckedListBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckedListBox1.SelectedIndexChanged
-        Dim regelsgeweten() As String
-        Dim regeltjes As String
+        Dim velden() As String
+        Dim regel As String
         Try
-            regeltjes = RichTextBox1.Lines(CheckedListBox1.SelectedIndex)
+            regel = RichTextBox1.Lines(CheckedListBox1.SelectedIndex)
         Catch ex As Exception
-            regeltjes = "‡"
+            regel = "‡"
         End Try
 
-        regelsgeweten = regeltjes.Split("‡")
-        TextBox11.Text = regelsgeweten(0)
+        velden = regel.Split("‡")
+        TextBox11.Text = velden(0)
         ' Two-field records have no elements 2 to 4, so each of those reads is caught and its box
         ' is emptied.
         Try
-            TextBox12.Text = regelsgeweten(1)
+            TextBox12.Text = velden(1)
         Catch ex As Exception
             TextBox12.Text = ""
         End Try
         Try
-            TextBox16.Text = regelsgeweten(2)
+            TextBox16.Text = velden(2)
         Catch ex As Exception
             TextBox16.Text = ""
         End Try
         Try
-            TextBox17.Text = regelsgeweten(3)
+            TextBox17.Text = velden(3)
         Catch ex As Exception
             TextBox17.Text = ""
         End Try
         Try
-            TextBox18.Text = regelsgeweten(4)
+            TextBox18.Text = velden(4)
         Catch ex As Exception
             TextBox18.Text = ""
         End Try
@@ -246,28 +246,28 @@ Partial Public Class Form1
     ''' 3 is via). The file must already exist, as in Button23.
     ''' </summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
-        Dim regelsgeweten() As String
-        Dim datein As String = Application.StartupPath & "\" & "bestemmingen.txt"
-        Dim lines As New List(Of String)(File.ReadAllLines(datein))
+        Dim velden() As String
+        Dim bestand As String = Application.StartupPath & "\" & "bestemmingen.txt"
+        Dim lines As New List(Of String)(File.ReadAllLines(bestand))
         If TextBox13.Text = "" And TextBox14.Text = "" And TextBox15.Text = "" Then
             lines.Add(TextBox1.Text & "‡" & TextBox2.Text)
         Else
             lines.Add(TextBox1.Text & "‡" & TextBox2.Text & "‡" & TextBox14.Text & "‡" & TextBox13.Text & "‡" & TextBox15.Text)
         End If
-        File.WriteAllLines(datein, lines.ToArray)
+        File.WriteAllLines(bestand, lines.ToArray)
         Label6.Text = Taal.bestisopg
         Timer1.Stop()
         Timer1.Start()
         CheckedListBox1.Items.Clear()
         RichTextBox1.Text = ""
-        RichTextBox1.Text = GetFileContents(datein, "")
-        If File.Exists(datein) Then
+        RichTextBox1.Text = GetFileContents(bestand, "")
+        If File.Exists(bestand) Then
             Try
-                Dim reader As StreamReader = New StreamReader(datein)
+                Dim reader As StreamReader = New StreamReader(bestand)
                 Do While reader.Peek <> -1
                     Dim regel As String = reader.ReadLine()
-                    regelsgeweten = regel.Split("‡")
-                    CheckedListBox1.Items.Add(regelsgeweten(0), True)
+                    velden = regel.Split("‡")
+                    CheckedListBox1.Items.Add(velden(0), True)
                 Loop
                 reader.Close()
             Catch ex As Exception
@@ -300,8 +300,8 @@ Partial Public Class Form1
     ''' edited to "A‡C", the file becomes row 0, "A‡C", row 2.
     ''' </summary>
     Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
-        Dim regelsgeweten() As String
-        Dim datein As String = Application.StartupPath & "\" & "bestemmingen.txt"
+        Dim velden() As String
+        Dim bestand As String = Application.StartupPath & "\" & "bestemmingen.txt"
         RichTextBox1.Select(RichTextBox1.GetFirstCharIndexFromLine(CheckedListBox1.SelectedIndex), RichTextBox1.Lines(CheckedListBox1.SelectedIndex).Length)
         If TextBox16.Text = "" And TextBox17.Text = "" And TextBox18.Text = "" Then
             RichTextBox1.SelectedText = TextBox11.Text & "‡" & TextBox12.Text
@@ -310,11 +310,11 @@ Partial Public Class Form1
         End If
         Dim rijen As Integer
         Dim writer As StreamWriter
-        If File.Exists(datein) Then
-            writer = New StreamWriter(datein)
+        If File.Exists(bestand) Then
+            writer = New StreamWriter(bestand)
         Else
-            Dim writer2 As New FileStream(datein, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
-            writer = New StreamWriter(writer2)
+            Dim fs As New FileStream(bestand, FileMode.OpenOrCreate, FileAccess.Write, FileShare.ReadWrite)
+            writer = New StreamWriter(fs)
         End If
         For rijen = 0 To CheckedListBox1.Items.Count - 1
             writer.WriteLine(RichTextBox1.Lines(rijen))
@@ -325,17 +325,17 @@ Partial Public Class Form1
         Timer1.Start()
         ' The index has to be saved before Items.Clear resets it to -1. Assigning it back
         ' reselects the same row, which reloads the edit fields and disables Button28 again.
-        Dim selrijnr As String = CheckedListBox1.SelectedIndex
+        Dim selrijnr As Integer = CheckedListBox1.SelectedIndex
         CheckedListBox1.Items.Clear()
         RichTextBox1.Text = ""
-        RichTextBox1.Text = GetFileContents(datein, "")
-        If File.Exists(datein) Then
+        RichTextBox1.Text = GetFileContents(bestand, "")
+        If File.Exists(bestand) Then
             Try
-                Dim reader As StreamReader = New StreamReader(datein)
+                Dim reader As StreamReader = New StreamReader(bestand)
                 Do While reader.Peek <> -1
                     Dim regel As String = reader.ReadLine()
-                    regelsgeweten = regel.Split("‡")
-                    CheckedListBox1.Items.Add(regelsgeweten(0), True)
+                    velden = regel.Split("‡")
+                    CheckedListBox1.Items.Add(velden(0), True)
                 Loop
                 reader.Close()
             Catch ex As Exception
@@ -364,7 +364,7 @@ Partial Public Class Form1
         Process.Start("mailto:webmaster@forms.example")
     End Sub
 
-    Private Sub Button29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
         updaten()
     End Sub
     ''' <summary>
@@ -472,40 +472,40 @@ Partial Public Class Form1
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         RadioButton10.Checked = True
         RichTextBox3.Text = ""
-        Dim fi As FileStream
-        fi = New FileStream(Application.StartupPath & "\" & "Plug-Ins\" & ComboBox1.SelectedItem & ".best", _
+        Dim fs As FileStream
+        fs = New FileStream(Application.StartupPath & "\" & "Plug-Ins\" & ComboBox1.SelectedItem & ".best", _
                    FileMode.Open, FileAccess.Read, FileShare.None)
-        RichTextBox3.LoadFile(fi, RichTextBoxStreamType.PlainText)
-        fi.Close()
-        fi.Dispose()
+        RichTextBox3.LoadFile(fs, RichTextBoxStreamType.PlainText)
+        fs.Close()
+        fs.Dispose()
         RichTextBox3.Text = DecryptString(RichTextBox3.Text)
-        Dim regelsgeweten() As String = RichTextBox3.Text.Split("‡")
+        Dim velden() As String = RichTextBox3.Text.Split("‡")
         ' Element 355 is missing in shorter templates, and a value that does not convert to
         ' Boolean also throws; both cases leave CheckBox1 unticked.
         Try
-            CheckBox1.Checked = regelsgeweten(355)
+            CheckBox1.Checked = velden(355)
         Catch ex As Exception
             CheckBox1.Checked = False
         End Try
-        If regelsgeweten(3) = "" Then
+        If velden(3) = "" Then
             LinkLabel8.Visible = False
             Label55.Visible = True
-            Label55.Text = regelsgeweten(1)
+            Label55.Text = velden(1)
         Else
             LinkLabel8.Visible = True
             Label55.Visible = False
-            LinkLabel8.Text = regelsgeweten(1)
-            If regelsgeweten(2) = 1 Then
-                LinkLabel8.Tag = "mailto:" & regelsgeweten(3)
+            LinkLabel8.Text = velden(1)
+            If velden(2) = 1 Then
+                LinkLabel8.Tag = "mailto:" & velden(3)
             Else
-                LinkLabel8.Tag = "http://" & regelsgeweten(3)
+                LinkLabel8.Tag = "http://" & velden(3)
             End If
         End If
-        TextBox1.Text = regelsgeweten(5)
-        TextBox2.Text = regelsgeweten(6)
-        TextBox14.Text = regelsgeweten(7)
-        TextBox13.Text = regelsgeweten(8)
-        TextBox15.Text = regelsgeweten(9)
+        TextBox1.Text = velden(5)
+        TextBox2.Text = velden(6)
+        TextBox14.Text = velden(7)
+        TextBox13.Text = velden(8)
+        TextBox15.Text = velden(9)
 
         ' Find returns -1 when the text is absent, so each optional row (via, from, number) is
         ' shown only when its placeholder occurs in the decrypted template. The number row checks

@@ -50,8 +50,6 @@ Partial Public Class Form1
                     If System.IO.File.Exists(locatie & "update.txt") Then System.IO.File.Delete(locatie & "update.txt")
                     versie = Label54.Text
                     If New Version(RichTextBox2.Text) > New Version(versie) Then
-                        ' do stuff for newer version
-
                         My.Computer.Network.DownloadFile("http://downloads.example/files.txt", locatie & "files.txt", "USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
                         Dim sr1 As New StreamReader(locatie & "files.txt")
                         While sr1.Peek <> -1
@@ -187,8 +185,7 @@ Partial Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Label7.Text = My.Application.Info.Copyright
-        Dim myFileVersion As FileVersionInfo = FileVersionInfo.GetVersionInfo(Application.ExecutablePath)
-        Label54.Text = Application.ProductVersion.ToString()
+        Label54.Text = Application.ProductVersion
         Dim bestand As String
         Me.Text = "Bestemming GTW " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor
 
@@ -197,15 +194,15 @@ Partial Public Class Form1
         FontResources(0) = "24 LED.ttf"
         FontResources(1) = "24 LED Bright.ttf"
         EmbedFonts = GetFont(FontResources)
-        Dim tijdelijk As String
-        tijdelijk = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\GTW\", "Taal", "")
-        If tijdelijk = "NL" Then
+        Dim taalcode As String
+        taalcode = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\GTW\", "Taal", "")
+        If taalcode = "NL" Then
             RadioButton7.Checked = True
             Taal.NL()
-        ElseIf tijdelijk = "EN" Then
+        ElseIf taalcode = "EN" Then
             RadioButton8.Checked = True
             Taal.EN()
-        ElseIf tijdelijk = "DE" Then
+        ElseIf taalcode = "DE" Then
             RadioButton9.Checked = True
             Taal.DE()
         Else
@@ -268,11 +265,11 @@ Partial Public Class Form1
         bestand = Application.StartupPath & "\bestemmingen.txt"
 
         If System.IO.File.Exists(bestand) Then
-            Dim My2Array As String()
+            Dim velden As String()
             Dim sr As New StreamReader(Application.StartupPath & "\bestemmingen.txt")
             While sr.Peek <> -1
-                My2Array = sr.ReadLine().Split("‡")
-                CheckedListBox1.Items.Add(My2Array(0), True)
+                velden = sr.ReadLine().Split("‡")
+                CheckedListBox1.Items.Add(velden(0), True)
             End While
             RichTextBox1.Text = GetFileContents(bestand, "")
             sr.Close()
@@ -289,11 +286,11 @@ FileShare.ReadWrite)
             Dim dirInfo As New System.IO.DirectoryInfo(Application.StartupPath & "\Plug-Ins\")
             Dim fileList As System.IO.FileInfo() = dirInfo.GetFiles("*.best")
             Dim fileInfo As System.IO.FileInfo
-            Dim vbArray As String()
+            Dim naamdelen As String()
             For Each fileInfo In fileList
                 ' List of available .best files present in installation dir
-                vbArray = fileInfo.Name.ToString().Split(".")
-                ComboBox1.Items.Add(vbArray(0))
+                naamdelen = fileInfo.Name.Split(".")
+                ComboBox1.Items.Add(naamdelen(0))
                 RadioButton10.Visible = True
                 ComboBox1.Visible = True
             Next
@@ -422,14 +419,9 @@ FileShare.ReadWrite)
         End If
     End Sub
 
-#Region " Update menu "
-
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Genereer()
     End Sub
-
-
-#End Region
 
     Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
         System.Diagnostics.Process.Start("http://www.webmaker.example/")
