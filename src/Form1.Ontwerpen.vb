@@ -32,40 +32,40 @@ Partial Public Class Form1
 
             ' Fields are separated by '‡' and keep fixed positions: 1 is the caption, 2 the
             ' link-type flag, 3 the address, 5 to 9 the initial texts and 355 the CheckBox1 flag.
-            Dim datafile() As String = RichTextBox3.Text.Split("‡"c)
+            Dim velden() As String = RichTextBox3.Text.Split("‡"c)
             ' Field 355 can be missing from a shorter file or can fail CBool; either way CheckBox1
             ' ends up unchecked instead of the handler failing.
             Try
-                CheckBox1.Checked = CBool(datafile(355))
+                CheckBox1.Checked = CBool(velden(355))
             Catch ex As Exception
                 CheckBox1.Checked = False
             End Try
 
             ' With no address in field 3, the caption is shown as the plain Label55. Otherwise it
             ' is shown as a clickable LinkLabel8 whose Tag holds the target.
-            If datafile(3) = "" Then
+            If velden(3) = "" Then
                 LinkLabel8.Visible = False
                 Label55.Visible = True
-                Label55.Text = datafile(1)
+                Label55.Text = velden(1)
             Else
                 LinkLabel8.Visible = True
                 Label55.Visible = False
-                LinkLabel8.Text = datafile(1)
-                If datafile(2) = 1 Then
-                    LinkLabel8.Tag = "mailto:" + datafile(3)
+                LinkLabel8.Text = velden(1)
+                If velden(2) = 1 Then
+                    LinkLabel8.Tag = "mailto:" + velden(3)
                 Else
-                    LinkLabel8.Tag = "http://" + datafile(3)
+                    LinkLabel8.Tag = "http://" + velden(3)
                 End If
             End If
 
-            TextBox1.Text = datafile(5)
-            TextBox2.Text = datafile(6)
+            TextBox1.Text = velden(5)
+            TextBox2.Text = velden(6)
 
             ' Fields 7, 8 and 9 prefill TextBox14, TextBox13 and TextBox15 even when the checks
             ' below hide those boxes.
-            TextBox14.Text = datafile(7)
-            TextBox13.Text = datafile(8)
-            TextBox15.Text = datafile(9)
+            TextBox14.Text = velden(7)
+            TextBox13.Text = velden(8)
+            TextBox15.Text = velden(9)
 
             ' The via row is shown when "$via" or "$VIA" is found. The van row uses "$van" or
             ' "$VAN", and the nr row only the lowercase "$nr".
@@ -183,7 +183,7 @@ Partial Public Class Form1
             End If
 
             ' The help button appears when either a .txt or a .pdf file with the definition's name
-            ' exists in Plug-Ins; Button35_Click_1 then opens it.
+            ' exists in Plug-Ins; Button35_Click then opens it.
             If IO.File.Exists(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem & ".txt") Or IO.File.Exists(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem & ".pdf") Then
                 Button35.Visible = True
             Else
@@ -197,7 +197,7 @@ Partial Public Class Form1
     ''' Each help file that exists is passed to Process.Start, which opens it with the shell's
     ''' associated program. If both exist, both are opened, the .txt first.
     ''' </summary>
-    Private Sub Button35_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
+    Private Sub Button35_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button35.Click
         If System.IO.File.Exists(Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem & ".txt") Then
             Dim info As New System.Diagnostics.ProcessStartInfo()
             info.FileName = Application.StartupPath & "\Plug-Ins\" & ComboBox1.SelectedItem & ".txt"
@@ -265,14 +265,14 @@ Partial Public Class Form1
     ''' item, so a selection must still exist while the download runs.
     ''' </summary>
     Private Sub OnDownloadProgressChanged2(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
-        Dim reading As Long = e.TotalBytesToReceive
-        Dim writing As Long = e.BytesReceived
+        Dim fileSize As Long = e.TotalBytesToReceive
+        Dim bytesReceived As Long = e.BytesReceived
         Dim percentage As Integer = e.ProgressPercentage
         Form4.ProgressBar1.Value = percentage
         Form4.Label1.Text = Taal.download(0) & (counter + 1) & Taal.download(1) & ListBox7.Items.Count & ": " & ListView1.SelectedItems.Item(0).Text
         ' Byte counts are divided by 1024 and rounded for display. For example, 153600 received
         ' bytes of 307200 shows as 150 of 300 kB.
-        Form4.Label2.Text = Math.Round(writing / 1024) & Taal.download(2) & Math.Round(reading / 1024) & " kB"
+        Form4.Label2.Text = Math.Round(bytesReceived / 1024) & Taal.download(2) & Math.Round(fileSize / 1024) & " kB"
     End Sub
 
 
@@ -342,7 +342,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
 
-        Dim whinfo() As String
+        Dim velden() As String
         Dim fs2 As FileStream
         Dim bestnaam As String
 
@@ -366,10 +366,10 @@ Partial Public Class Form1
 
                     RichTextBox3.Text = DecryptString(RichTextBox3.Text)
 
-                    whinfo = RichTextBox3.Text.Split("‡"c)
+                    velden = RichTextBox3.Text.Split("‡"c)
                     ' The first field must be "Savedversion3"; any other header shows
                     ' Taal.ongeldig1 and nothing is loaded.
-                    If whinfo(0) = "Savedversion3" Then
+                    If velden(0) = "Savedversion3" Then
                         Dim bestnaamzonderext() As String
                         bestnaam = OpenFileDialog2.FileName
                         ' The base name is the text after the last path separator, cut at the
@@ -387,29 +387,28 @@ Partial Public Class Form1
                             Form5.gew = "0"
                         End If
 
-                        Form5.TextBox4.Text = bestnaamzonderext(0).ToString
+                        Form5.TextBox4.Text = bestnaamzonderext(0)
 
                         Try
 
 
                             ' The .afb background must exist and be readable. Any error from here
-                            ' on, including a missing field in whinfo, reaches the inner Catch,
+                            ' on, including a missing field in velden, reaches the inner Catch,
                             ' which closes Form5 and Form6 and shows Taal.lezen.
                             Dim fs As New FileStream(Application.StartupPath & "\Plug-Ins\" & bestnaamzonderext(0) & ".afb", FileMode.Open, FileAccess.Read)
                             Dim img As Image = Image.FromStream(fs)
-                            Dim bm As Bitmap
+                            Dim achtergrond As Bitmap
                             ' The image is copied into a new Bitmap before the stream is disposed,
                             ' because an Image from FromStream needs its stream to stay open while
                             ' it is used.
-                            bm = New Bitmap(img)
-                            Dim afbm As New Size
+                            achtergrond = New Bitmap(img)
+                            Dim grootte As Size = achtergrond.Size
                             fs.Dispose()
                             img.Dispose()
-                            afbm = bm.Size
                             ' Only square backgrounds 64, 128, 256, 512 or 1024 pixels wide are
                             ' accepted. A 256x256 image passes, while 256x128 shows Taal.nietjuist
                             ' and returns.
-                            If afbm.Height = afbm.Width And (afbm.Width = 64 Or afbm.Width = 128 Or afbm.Width = 256 Or afbm.Width = 512 Or afbm.Width = 1024) Then
+                            If grootte.Height = grootte.Width And (grootte.Width = 64 Or grootte.Width = 128 Or grootte.Width = 256 Or grootte.Width = 512 Or grootte.Width = 1024) Then
 
                                 ' The main form stays disabled while the layout is edited, unless
                                 ' Form7.CheckBox3 is checked.
@@ -427,28 +426,28 @@ Partial Public Class Form1
                                 Threading.Thread.Sleep(100)
                                 ' Form6 is sized to the image plus 6 pixels in width and 28 in
                                 ' height. For example, a 256 image gives a 262x284 form.
-                                Form6.Width = (afbm.Width + 6)
-                                Form6.Height = (afbm.Height + 28)
-                                Form6.BackgroundImage = bm
+                                Form6.Width = (grootte.Width + 6)
+                                Form6.Height = (grootte.Height + 28)
+                                Form6.BackgroundImage = achtergrond
                                 ' NumericUpDown1 and 2 may range up to the image size.
                                 ' NumericUpDown3 and 4 are limited to the space left after the
                                 ' current left (NumericUpDown2) and top (NumericUpDown1); for
                                 ' example, width 256 with NumericUpDown2 at 40 allows 216.
-                                Form5.NumericUpDown1.Maximum = afbm.Width
-                                Form5.NumericUpDown2.Maximum = afbm.Height
-                                Form5.NumericUpDown3.Maximum = afbm.Width - Form5.NumericUpDown2.Value
-                                Form5.NumericUpDown4.Maximum = afbm.Height - Form5.NumericUpDown1.Value
-                                Form5.TextBox5.Text = whinfo(1)
+                                Form5.NumericUpDown1.Maximum = grootte.Width
+                                Form5.NumericUpDown2.Maximum = grootte.Height
+                                Form5.NumericUpDown3.Maximum = grootte.Width - Form5.NumericUpDown2.Value
+                                Form5.NumericUpDown4.Maximum = grootte.Height - Form5.NumericUpDown1.Value
+                                Form5.TextBox5.Text = velden(1)
                                 ' Field 2 is used as an index into ComboBox2, so it must name an
                                 ' existing entry.
-                                Form5.ComboBox2.SelectedIndex = whinfo(2)
-                                Form5.TextBox11.Text = whinfo(3)
-                                Form5.TextBox6.Text = whinfo(4)
-                                Form5.TextBox3.Text = whinfo(5)
-                                Form5.TextBox7.Text = whinfo(6)
-                                Form5.TextBox9.Text = whinfo(7)
-                                Form5.TextBox8.Text = whinfo(8)
-                                Form5.TextBox10.Text = whinfo(9)
+                                Form5.ComboBox2.SelectedIndex = velden(2)
+                                Form5.TextBox11.Text = velden(3)
+                                Form5.TextBox6.Text = velden(4)
+                                Form5.TextBox3.Text = velden(5)
+                                Form5.TextBox7.Text = velden(6)
+                                Form5.TextBox9.Text = velden(7)
+                                Form5.TextBox8.Text = velden(8)
+                                Form5.TextBox10.Text = velden(9)
 
                                 Dim resolutionx As Integer = Screen.PrimaryScreen.Bounds.Width
                                 Dim resolutiony As Integer = Screen.PrimaryScreen.Bounds.Height
@@ -460,7 +459,7 @@ Partial Public Class Form1
                                 Form6.Location = New Point(buitenbreedte / 2, buitenhoogte / 2)
 
                                 Try
-                                    Form5.CheckBox4.Checked = CBool(whinfo(355))
+                                    Form5.CheckBox4.Checked = CBool(velden(355))
                                 Catch ex As Exception
                                     Form5.CheckBox4.Checked = False
                                 End Try
@@ -473,17 +472,17 @@ Partial Public Class Form1
                                 ' at field 354, just before the flag at 355.
                                 For i As Integer = 0 To 14
 
-                                    Form6.LBL(i).Visible = CBool(whinfo(10 + i * 23))
+                                    Form6.LBL(i).Visible = CBool(velden(10 + i * 23))
                                     ' A '†' in a stored text becomes a line break. The text is
                                     ' kept in Form6.texten rather than written to the label here.
-                                    Form6.texten(i) = whinfo(11 + i * 23).ToString.Replace("†", vbCrLf)
-                                    Form6.LBL(i).Left = CInt(whinfo(12 + i * 23))
-                                    Form6.LBL(i).Top = CInt(whinfo(13 + i * 23))
-                                    Form6.LBL(i).Width = CInt(whinfo(14 + i * 23))
-                                    Form6.LBL(i).Height = CInt(whinfo(15 + i * 23))
+                                    Form6.texten(i) = velden(11 + i * 23).Replace("†", vbCrLf)
+                                    Form6.LBL(i).Left = CInt(velden(12 + i * 23))
+                                    Form6.LBL(i).Top = CInt(velden(13 + i * 23))
+                                    Form6.LBL(i).Width = CInt(velden(14 + i * 23))
+                                    Form6.LBL(i).Height = CInt(velden(15 + i * 23))
 
-                                    Dim lettertype As String = whinfo(16 + i * 23)
-                                    Dim lettergrootte As Integer = CInt(whinfo(17 + i * 23))
+                                    Dim lettertype As String = velden(16 + i * 23)
+                                    Dim lettergrootte As Integer = CInt(velden(17 + i * 23))
                                     Form6.lettergrootte(i) = lettergrootte
 
                                     ' "LCD" and "LCD Helder" both load the two font files through
@@ -491,90 +490,88 @@ Partial Public Class Form1
                                     ' collection respectively, and record helder as "0" or "1";
                                     ' any other font records "2".
                                     If lettertype = "LCD" Then
-                                        Dim pfc As New System.Drawing.Text.PrivateFontCollection()
                                         Dim fonts(1) As String
                                         fonts(0) = "24 LED.ttf"
                                         fonts(1) = "24 LED Bright.ttf"
-                                        pfc = GetFont(fonts)
+                                        Dim pfc As System.Drawing.Text.PrivateFontCollection = GetFont(fonts)
                                         Dim myFont As New Font(pfc.Families(0), lettergrootte, System.Drawing.FontStyle.Regular)
                                         Form6.LBL(i).Font = myFont
                                         Form6.helder(i) = "0"
                                     ElseIf lettertype = "LCD Helder" Then
-                                        Dim pfc As New System.Drawing.Text.PrivateFontCollection()
                                         Dim fonts(1) As String
                                         fonts(0) = "24 LED.ttf"
                                         fonts(1) = "24 LED Bright.ttf"
-                                        pfc = GetFont(fonts)
+                                        Dim pfc As System.Drawing.Text.PrivateFontCollection = GetFont(fonts)
                                         Dim myFont As New Font(pfc.Families(1), lettergrootte, System.Drawing.FontStyle.Regular)
                                         Form6.LBL(i).Font = myFont
                                         Form6.helder(i) = "1"
                                     Else
 
-                                        Dim fs3 As System.Drawing.FontStyle = FontStyle.Regular
+                                        Dim stijl As System.Drawing.FontStyle = FontStyle.Regular
 
                                         ' Style flags are stored as "True" or "False", and each one
                                         ' adds its FontStyle bit. Because the bits are distinct,
                                         ' Bold (1) plus Italic (2) gives 3, the same as combining
                                         ' them with Or.
-                                        If CBool(whinfo(18 + i * 23)) Then
-                                            fs3 = fs3 + FontStyle.Bold
+                                        If CBool(velden(18 + i * 23)) Then
+                                            stijl = stijl + FontStyle.Bold
                                         End If
-                                        If CBool(whinfo(19 + i * 23)) Then
-                                            fs3 = fs3 + FontStyle.Italic
+                                        If CBool(velden(19 + i * 23)) Then
+                                            stijl = stijl + FontStyle.Italic
                                         End If
-                                        If CBool(whinfo(20 + i * 23)) Then
-                                            fs3 = fs3 + FontStyle.Underline
+                                        If CBool(velden(20 + i * 23)) Then
+                                            stijl = stijl + FontStyle.Underline
                                         End If
-                                        If CBool(whinfo(21 + i * 23)) Then
-                                            fs3 = fs3 + FontStyle.Strikeout
+                                        If CBool(velden(21 + i * 23)) Then
+                                            stijl = stijl + FontStyle.Strikeout
                                         End If
 
                                         ' If the named font cannot be created, a message naming it
                                         ' is shown and Verdana is used instead, with the same size
                                         ' and style.
                                         Try
-                                            Dim pfc As New System.Drawing.Font(lettertype, lettergrootte, fs3)
-                                            Form6.LBL(i).Font = pfc
+                                            Dim newfont As New System.Drawing.Font(lettertype, lettergrootte, stijl)
+                                            Form6.LBL(i).Font = newfont
                                         Catch ex As Exception
                                             MessageBox.Show(Taal.letterverd(0) & lettertype & Taal.letterverd(1))
-                                            Dim pfc As New System.Drawing.Font("Verdana", lettergrootte, fs3)
-                                            Form6.LBL(i).Font = pfc
+                                            Dim newfont As New System.Drawing.Font("Verdana", lettergrootte, stijl)
+                                            Form6.LBL(i).Font = newfont
                                         End Try
                                         Form6.helder(i) = "2"
                                     End If
 
                                     ' Empty vanaf or verander fields are written back as 0 before
                                     ' Convert.ToInt32, so older or blank entries still load.
-                                    If whinfo(22 + i * 23) = "" Then
-                                        whinfo(22 + i * 23) = 0
+                                    If velden(22 + i * 23) = "" Then
+                                        velden(22 + i * 23) = 0
                                     End If
-                                    Form6.vanaf(i) = Convert.ToInt32(whinfo(22 + i * 23))
+                                    Form6.vanaf(i) = Convert.ToInt32(velden(22 + i * 23))
 
 
-                                    If whinfo(23 + i * 23) = "" Then
-                                        whinfo(23 + i * 23) = 0
+                                    If velden(23 + i * 23) = "" Then
+                                        velden(23 + i * 23) = 0
                                     End If
-                                    Form6.verander(i) = Convert.ToInt32(whinfo(23 + i * 23))
+                                    Form6.verander(i) = Convert.ToInt32(velden(23 + i * 23))
 
                                     ' The colour fields are strings converted to integers. A value
                                     ' outside 0 to 255 makes FromArgb throw, which ends the load
                                     ' through the inner Catch.
-                                    Form6.LBL(i).ForeColor = System.Drawing.Color.FromArgb(whinfo(24 + i * 23), whinfo(25 + i * 23), whinfo(26 + i * 23))
+                                    Form6.LBL(i).ForeColor = System.Drawing.Color.FromArgb(velden(24 + i * 23), velden(25 + i * 23), velden(26 + i * 23))
 
                                     ' The three background colour fields are read only when the
                                     ' marker is not "Trans". They still take their places in the
                                     ' record, so the 23-field stride stays fixed.
-                                    If whinfo(27 + i * 23) = "Trans" Then
+                                    If velden(27 + i * 23) = "Trans" Then
                                         Form6.LBL(i).BackColor = System.Drawing.Color.Transparent
                                     Else
-                                        Form6.LBL(i).BackColor = System.Drawing.Color.FromArgb(whinfo(28 + i * 23), whinfo(29 + i * 23), whinfo(30 + i * 23))
+                                        Form6.LBL(i).BackColor = System.Drawing.Color.FromArgb(velden(28 + i * 23), velden(29 + i * 23), velden(30 + i * 23))
                                     End If
 
                                     ' Alignment is stored as the integer value of a
                                     ' ContentAlignment member.
-                                    Form6.LBL(i).TextAlign = CInt(whinfo(31 + i * 23))
+                                    Form6.LBL(i).TextAlign = CInt(velden(31 + i * 23))
 
-                                    Form6.rand(i) = whinfo(32 + i * 23)
+                                    Form6.rand(i) = velden(32 + i * 23)
 
                                     Threading.Thread.Sleep(10)
                                 Next i
