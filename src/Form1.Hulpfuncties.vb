@@ -39,15 +39,15 @@ Partial Public Class Form1
         'Purpose:   Laad een ge-embedde font.
         'Note:      Om met de private font binnen een designer te kunnen werken moet men formulieren die gebruik maken van de private font eerst toevoegen. Vervolgens kan men pas de Form1.Designer.vb file openen en daar de Me.Font eigenschap van het formulier aanpassen.
         '---------------------------------------------------
-        Dim Paclass As String = "Bestemming_GTW"
+        Dim RootNamespace As String = "Bestemming_GTW"
         Dim IoFontData As IO.Stream
         Dim Ctr As Integer
         Dim PrivateFonts As New Drawing.Text.PrivateFontCollection
         '-------------
         For Ctr = 0 To FontResource.GetUpperBound(0)
-            IoFontData = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(Paclass & "." & FontResource(Ctr))
+            IoFontData = System.Reflection.Assembly.GetExecutingAssembly.GetManifestResourceStream(RootNamespace & "." & FontResource(Ctr))
             Dim BytesFontData(IoFontData.Length - 1) As Byte
-            IoFontData.Read(BytesFontData, 0, Int(CInt(IoFontData.Length)))
+            IoFontData.Read(BytesFontData, 0, CInt(IoFontData.Length))
             IoFontData.Close()
             Dim UnManagedHandle As IntPtr = Marshal.AllocHGlobal(Marshal.SizeOf(GetType(Byte)) * BytesFontData.Length)
             Marshal.Copy(BytesFontData, 0, UnManagedHandle, BytesFontData.Length)
@@ -80,14 +80,14 @@ Partial Public Class Form1
 
     Public Function EncryptString(ByVal Input As String) As String
 
-        Dim ByteInput() As Byte = (System.Text.Encoding.UTF8.GetBytes(Input))
-        Dim TrippleDESProvider As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider
+        Dim ByteInput() As Byte = System.Text.Encoding.UTF8.GetBytes(Input)
+        Dim TripleDESProvider As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider
 
-        TrippleDESProvider.Key = EncryptionKey
-        TrippleDESProvider.IV = IV
+        TripleDESProvider.Key = EncryptionKey
+        TripleDESProvider.IV = IV
 
 
-        Return Convert.ToBase64String(TrippleDESProvider.CreateEncryptor().TransformFinalBlock(ByteInput, 0, ByteInput.Length))
+        Return Convert.ToBase64String(TripleDESProvider.CreateEncryptor().TransformFinalBlock(ByteInput, 0, ByteInput.Length))
 
     End Function
 
@@ -95,12 +95,12 @@ Partial Public Class Form1
     Public Function DecryptString(ByVal Input As String) As String
 
         Dim ByteInput() As Byte = Convert.FromBase64String(Input)
-        Dim TrippleDESProvider As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider
+        Dim TripleDESProvider As TripleDESCryptoServiceProvider = New TripleDESCryptoServiceProvider
 
-        TrippleDESProvider.Key = EncryptionKey
-        TrippleDESProvider.IV = IV
+        TripleDESProvider.Key = EncryptionKey
+        TripleDESProvider.IV = IV
 
-        Return System.Text.Encoding.UTF8.GetString(TrippleDESProvider.CreateDecryptor().TransformFinalBlock(ByteInput, 0, ByteInput.Length))
+        Return System.Text.Encoding.UTF8.GetString(TripleDESProvider.CreateDecryptor().TransformFinalBlock(ByteInput, 0, ByteInput.Length))
 
     End Function
 

@@ -4,7 +4,6 @@
 ''' </summary>
 Public Class Form2
 
-    'MAKE SCREENSHOT
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Stop()
         ' One fixed path per variant, below the MSTS folder: RadioButton1 Arriva Merwedelingelijn,

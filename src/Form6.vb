@@ -82,7 +82,6 @@ Class Form6
         Return fBmp
     End Function
 
-    'MAKE SCREENSHOT
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'Delay the screenshot
         Timer1.Stop()
@@ -106,18 +105,16 @@ Class Form6
     ''' MSTS folder. Form2 makes the GTW sign through this too. True when the .ace was moved there.
     ''' </summary>
     Friend Shared Function MaakAce(ByVal venster As Form, ByVal bestandsnaam As String) As Boolean
-        Dim img As Bitmap = (GetFormImage(venster))
+        Dim img As Bitmap = GetFormImage(venster)
         img.Save((templocation + "\bestemming.bmp").Replace("\"c, IO.Path.DirectorySeparatorChar), System.Drawing.Imaging.ImageFormat.Png)
         venster.Visible = False
 
-        'BITMAP CONVERToR
-        Dim output As String
         ' This takes the last path segment as the converter's output name, so "\x\front.ace" gives
         ' "front.ace".
         Dim arr() As String = bestandsnaam.Split("\"c)
         Dim file As String = arr(arr.GetUpperBound(0))
-        Dim killdir As String = Form1.TextBox4.Text
-        Dim checkRoute As String = 0
+        Dim mstsmap As String = Form1.TextBox4.Text
+        Dim pogingen As Integer = 0
         Dim gemaakt As Boolean = False
         Dim p1 As New ProcessStartInfo()
         p1.FileName = Form1.TextBox3.Text + "\aceit.exe"
@@ -128,35 +125,35 @@ Class Form6
         Catch ex As Exception
             ' Without AceIt there is nothing to wait for.
             MessageBox.Show(Taal.aceit1)
-            checkRoute = 20
+            pogingen = 20
         End Try
         Threading.Thread.Sleep(250)
         ' The loop checks for the output every 250 ms up to 20 times, about five seconds after the
         ' first wait. If the file never appears, the loop ends without a message and without the
         ' .ace.
-        Do While checkRoute < 20
+        Do While pogingen < 20
             If IO.File.Exists(templocation + "\" + file) Then
                 Try
                     ' Any existing target is deleted first so the move does not fail on it. The
                     ' error is ignored when there is nothing to delete.
-                    My.Computer.FileSystem.DeleteFile(killdir + bestandsnaam)
+                    My.Computer.FileSystem.DeleteFile(mstsmap + bestandsnaam)
                 Catch
                 End Try
                 Try
                     ' The target path joins the two strings without adding a separator.
-                    My.Computer.FileSystem.MoveFile(templocation + "\" + file, killdir + bestandsnaam)
-                    checkRoute = 20
+                    My.Computer.FileSystem.MoveFile(templocation + "\" + file, mstsmap + bestandsnaam)
+                    pogingen = 20
                     gemaakt = True
                     Form1.Timer1.Stop()
                     Form1.Timer1.Start()
                 Catch ex As Exception
                     ' If the move fails, a message is shown and the loop ends.
                     MessageBox.Show(Taal.mstsniet)
-                    checkRoute = 20
+                    pogingen = 20
                 End Try
             Else
                 Threading.Thread.Sleep(250)
-                checkRoute = checkRoute + 1
+                pogingen = pogingen + 1
             End If
         Loop
         'Delete the temp file.
