@@ -1,5 +1,4 @@
 Imports System.Drawing.Text
-Imports System.Runtime.InteropServices
 Imports System.IO
 
 ''' <summary>
@@ -16,9 +15,6 @@ Public Class Form5
 
     ' Lettertypes
     Private EmbedFonts As New PrivateFontCollection()
-    <DllImport("Gdi32.dll", EntryPoint:="AddFontMemResourceEx", CharSet:=CharSet.Auto, SetLastError:=True)>
-    Private Shared Function AddFontMemResourceEx(pbFont As IntPtr, cbFont As Integer, pdv As Integer, ByRef pcFonts As Integer) As IntPtr
-    End Function
     ''' <summary>
     ''' Two slots (upper bound 1) for the LED font file names that Form5_Load hands to
     ''' Form1.GetFont.
@@ -33,8 +29,6 @@ Public Class Form5
     ''' </summary>
     Public opgeslagen As String = "1"
 
-    ' Opmaak
-    Public opmaaks() As String
     ''' <summary>
     ''' Set to "0" by SetData and by the field-count handler while they load a field's position and
     ''' size, so the four position/size ValueChanged handlers skip waardes; otherwise setting Top
@@ -72,14 +66,12 @@ Public Class Form5
                 Dim h As String = NumericUpDown4.Value
 
                 Dim Afb As New Drawing.Bitmap(OpenFileDialog1.FileName)
-                Dim S As New Size
+                Dim S As Size = Afb.Size
                 Dim Scherm_HoogteBreedte As Rectangle
-                Dim Y_Screen As Integer
-                Dim X_screen As Integer
-                Dim x_middel As Integer
-                Dim Y_midden As Integer
-
-                S = Afb.Size
+                Dim schermbreedte As Integer
+                Dim schermhoogte As Integer
+                Dim buitenbreedte As Integer
+                Dim buitenhoogte As Integer
 
                 If S.Height = S.Width And (S.Width = 64 Or S.Width = 128 Or S.Width = 256 Or S.Width = 512 Or S.Width = 1024) Then
                     TextBox1.Text = OpenFileDialog1.FileName
@@ -103,16 +95,14 @@ Public Class Form5
                     NumericUpDown4.Maximum = S.Height - NumericUpDown1.Value
                     'Centreren
                     Scherm_HoogteBreedte = Screen.PrimaryScreen.Bounds
-                    Y_Screen = Scherm_HoogteBreedte.Width
-                    Scherm_HoogteBreedte = Screen.PrimaryScreen.Bounds
-                    X_screen = Scherm_HoogteBreedte.Height
-                    ' Y_Screen holds the screen width and X_screen its height; halving the spare
-                    ' space centres Form6, so a 1920×1080 screen and a 262×284 form give the point
-                    ' (829, 398).
-                    x_middel = Y_Screen - Form6.Width
-                    Y_midden = X_screen - Form6.Height
+                    schermbreedte = Scherm_HoogteBreedte.Width
+                    schermhoogte = Scherm_HoogteBreedte.Height
+                    ' Halving the spare width and height of the screen centres Form6, so a
+                    ' 1920×1080 screen and a 262×284 form give the point (829, 398).
+                    buitenbreedte = schermbreedte - Form6.Width
+                    buitenhoogte = schermhoogte - Form6.Height
 
-                    Form6.Location = New Point(x_middel / 2, Y_midden / 2)
+                    Form6.Location = New Point(buitenbreedte / 2, buitenhoogte / 2)
 
                     ' Only when a size editor has been clamped to zero are all four values
                     ' restored, each from its saved string or, if that exceeds the new maximum,
@@ -243,7 +233,7 @@ Public Class Form5
             ' of 3 moves the selection to field 3; the index is then read fresh below.
             NumericUpDown7.Maximum = NumericUpDown6.Value
 
-            Dim index As String = NumericUpDown7.Value - 1
+            Dim index As Integer = NumericUpDown7.Value - 1
 
             ' helder selects the font mode: "0" is the LED font, "1" the bright LED font, anything
             ' else a font from FontDialog1. The size goes into NumericUpDown5 before the radio
@@ -544,24 +534,21 @@ Public Class Form5
         If TextBox1.Text = "" Then
         Else
 
-            Dim name1 As String = NumericUpDown7.Value - 1
-
-            Dim myfont As Drawing.Font
-            myfont = Form6.LBL(name1).Font
+            Dim index As Integer = NumericUpDown7.Value - 1
 
             If Form6.helder(NumericUpDown7.Value - 1) = "0" Then
 
-                NumericUpDown5.Value = Form6.LBL(name1).Font.Size
+                NumericUpDown5.Value = Form6.LBL(index).Font.Size
                 RadioButton2.Checked = True
 
             ElseIf Form6.helder(NumericUpDown7.Value - 1) = "1" Then
 
-                NumericUpDown5.Value = Form6.LBL(name1).Font.Size
+                NumericUpDown5.Value = Form6.LBL(index).Font.Size
                 RadioButton3.Checked = True
 
             Else
 
-                FontDialog1.Font = Form6.LBL(name1).Font
+                FontDialog1.Font = Form6.LBL(index).Font
                 RadioButton1.Checked = True
                 opmaak()
             End If
@@ -569,21 +556,21 @@ Public Class Form5
             reageer = "0"
 
 
-            NumericUpDown1.Value = Form6.LBL(name1).Top
-            NumericUpDown2.Value = Form6.LBL(name1).Left
+            NumericUpDown1.Value = Form6.LBL(index).Top
+            NumericUpDown2.Value = Form6.LBL(index).Left
             ' The size maxima are recomputed from this field's top and left before width and
             ' height are assigned, so those values are checked against this field's room and not
             ' the previous field's.
             NumericUpDown3.Maximum = NumericUpDown2.Maximum - NumericUpDown2.Value
             NumericUpDown4.Maximum = NumericUpDown1.Maximum - NumericUpDown1.Value
 
-            NumericUpDown3.Value = Form6.LBL(name1).Width
-            NumericUpDown4.Value = Form6.LBL(name1).Height
+            NumericUpDown3.Value = Form6.LBL(index).Width
+            NumericUpDown4.Value = Form6.LBL(index).Height
 
             ' These set the threshold and reduction editors, whose ValueChanged handlers write the
             ' same values back into Form6 and re-render.
-            NumericUpDown8.Value = Form6.vanaf(name1)
-            NumericUpDown9.Value = Form6.verander(name1)
+            NumericUpDown8.Value = Form6.vanaf(index)
+            NumericUpDown9.Value = Form6.verander(index)
 
             If Form6.rand(NumericUpDown7.Value - 1) = "1" Then
                 CheckBox1.Checked = True
@@ -593,22 +580,22 @@ Public Class Form5
 
             ' Assigning the text raises TextBox2_TextChanged, which stores it back in texten and
             ' calls teksten.
-            TextBox2.Text = Form6.texten(name1)
+            TextBox2.Text = Form6.texten(index)
 
             reageer = "1"
 
-            Label11.BackColor = Form6.LBL(name1).ForeColor
-            ColorDialog1.Color = Form6.LBL(name1).ForeColor
+            Label11.BackColor = Form6.LBL(index).ForeColor
+            ColorDialog1.Color = Form6.LBL(index).ForeColor
 
             teksten()
 
-            If Form6.LBL(name1).BackColor = Color.Transparent Then
+            If Form6.LBL(index).BackColor = Color.Transparent Then
                 Label30.BackColor = Color.Transparent
                 Label30.Text = Taal.transparant
                 CheckBox2.Checked = True
             Else
-                ColorDialog3.Color = Form6.LBL(name1).BackColor
-                Label30.BackColor = Form6.LBL(name1).BackColor
+                ColorDialog3.Color = Form6.LBL(index).BackColor
+                Label30.BackColor = Form6.LBL(index).BackColor
                 Label30.Text = ""
                 CheckBox2.Checked = False
             End If
@@ -772,7 +759,7 @@ Public Class Form5
                 ElseIf Form6.helder(i) = "1" Then
                     RichTextBox4.Text = RichTextBox4.Text & "LCD Helder"
                 Else
-                    RichTextBox4.Text = RichTextBox4.Text & Form6.LBL(i).Font.Name.ToString
+                    RichTextBox4.Text = RichTextBox4.Text & Form6.LBL(i).Font.Name
                 End If
 
                 ' oude SAVEBESTAND naar nieuw
@@ -865,8 +852,8 @@ Public Class Form5
             Dim bestand As FileInfo
             Form1.ComboBox1.Items.Clear()
             For Each bestand In files
-                Dim New1() As String = bestand.Name.ToString.Split(".")
-                Form1.ComboBox1.Items.Add(New1(0))
+                Dim naamdelen() As String = bestand.Name.Split(".")
+                Form1.ComboBox1.Items.Add(naamdelen(0))
                 Form1.RadioButton10.Visible = True
                 Form1.ComboBox1.Visible = True
             Next
@@ -1047,20 +1034,19 @@ Public Class Form5
                     Else
                         ' For a system font the style is rebuilt from the label's current flags
                         ' using the FontStyle values Bold 1, Italic 2, Underline 4 and Strikeout
-                        ' 8, so bold plus underline gives 5; each Boolean is compared with "true",
-                        ' which VB converts to True.
+                        ' 8, so bold plus underline gives 5.
                         Dim myFontStyle As FontStyle = FontStyle.Regular
-                        If Form6.LBL(i).Font.Bold = "true" Then
-                            myFontStyle = myFontStyle + 1
+                        If Form6.LBL(i).Font.Bold Then
+                            myFontStyle = myFontStyle + FontStyle.Bold
                         End If
-                        If Form6.LBL(i).Font.Italic = "true" Then
-                            myFontStyle = myFontStyle + 2
+                        If Form6.LBL(i).Font.Italic Then
+                            myFontStyle = myFontStyle + FontStyle.Italic
                         End If
-                        If Form6.LBL(i).Font.Underline = "true" Then
-                            myFontStyle = myFontStyle + 4
+                        If Form6.LBL(i).Font.Underline Then
+                            myFontStyle = myFontStyle + FontStyle.Underline
                         End If
-                        If Form6.LBL(i).Font.Strikeout = "true" Then
-                            myFontStyle = myFontStyle + 8
+                        If Form6.LBL(i).Font.Strikeout Then
+                            myFontStyle = myFontStyle + FontStyle.Strikeout
                         End If
                         Dim naam As String = Form6.LBL(i).Font.Name
 
@@ -1093,17 +1079,17 @@ Public Class Form5
 
                     Else
                         Dim myFontStyle As FontStyle = FontStyle.Regular
-                        If Form6.LBL(i).Font.Bold = "true" Then
-                            myFontStyle = myFontStyle + 1
+                        If Form6.LBL(i).Font.Bold Then
+                            myFontStyle = myFontStyle + FontStyle.Bold
                         End If
-                        If Form6.LBL(i).Font.Italic = "true" Then
-                            myFontStyle = myFontStyle + 2
+                        If Form6.LBL(i).Font.Italic Then
+                            myFontStyle = myFontStyle + FontStyle.Italic
                         End If
-                        If Form6.LBL(i).Font.Underline = "true" Then
-                            myFontStyle = myFontStyle + 4
+                        If Form6.LBL(i).Font.Underline Then
+                            myFontStyle = myFontStyle + FontStyle.Underline
                         End If
-                        If Form6.LBL(i).Font.Strikeout = "true" Then
-                            myFontStyle = myFontStyle + 8
+                        If Form6.LBL(i).Font.Strikeout Then
+                            myFontStyle = myFontStyle + FontStyle.Strikeout
                         End If
                         Dim naam As String = Form6.LBL(i).Font.Name
                         Dim myFont As New Drawing.Font(naam, Form6.lettergrootte(i), myFontStyle)
@@ -1151,9 +1137,9 @@ Public Class Form5
     Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
 
         If Not TextBox11.Text = "" Then 'linkje ingevuld
-            If ComboBox2.SelectedIndex = "0" Then
+            If ComboBox2.SelectedIndex = 0 Then
                 System.Diagnostics.Process.Start("http://" & TextBox11.Text)
-            ElseIf ComboBox2.SelectedIndex = "1" Then
+            ElseIf ComboBox2.SelectedIndex = 1 Then
                 System.Diagnostics.Process.Start("mailto:" & TextBox11.Text)
             Else
                 MessageBox.Show(Taal.voorongeldig)
@@ -1336,17 +1322,17 @@ Public Class Form5
             TextBox6.Text = ""
 
             ' haal "\trains\trainset" uit de naam
-            Dim o() As String = OpenFileDialog2.FileName.Split("\"c, Path.DirectorySeparatorChar)
+            Dim delen() As String = OpenFileDialog2.FileName.Split("\"c, Path.DirectorySeparatorChar)
             Dim n As Integer = 0
 
             ' The first segment equal to "trains" in any case starts the kept part, with its
             ' original casing: "C:\MSTS\Trains\Trainset\ICM\icm.ace" becomes
             ' "\Trains\Trainset\ICM\icm.ace". A path without such a segment leaves the box empty,
             ' as it was cleared above.
-            For Each s As String In o
+            For Each s As String In delen
                 If s.ToLower = "trains" Then
-                    For p As Integer = n To o.Length - 1
-                        TextBox6.Text = TextBox6.Text & "\" & o(p)
+                    For p As Integer = n To delen.Length - 1
+                        TextBox6.Text = TextBox6.Text & "\" & delen(p)
                     Next p
 
                     Exit Sub ' zelfde folder
