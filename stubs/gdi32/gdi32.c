@@ -2,7 +2,7 @@
  * Stand-in for Windows' gdi32.dll under Mono on Linux (not the real library).
  * It holds only the two functions that the program calls:
  *   BitBlt               copies the pixels of a window into a bitmap (Form6.GetFormImage);
- *   AddFontMemResourceEx makes font bytes from memory known to fontconfig (Form1/Form5.GetFont).
+ *   AddFontMemResourceEx makes font bytes from memory known to fontconfig (Form1.GetFont).
  * Under Mono, Graphics.GetHdc() hands out libgdiplus' GpGraphics pointer; its second field
  * (after an int) is the cairo_t that draws on the window or the bitmap.
  */
