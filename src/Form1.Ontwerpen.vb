@@ -368,7 +368,7 @@ Partial Public Class Form1
 
                     velden = RichTextBox3.Text.Split("‡"c)
                     ' The first field must be "Savedversion3"; any other header shows
-                    ' Taal.ongeldig1 and nothing is loaded.
+                    ' Taal.ongeldigeversie and nothing is loaded.
                     If velden(0) = "Savedversion3" Then
                         Dim bestnaamzonderext() As String
                         bestnaam = OpenFileDialog2.FileName
@@ -607,7 +607,7 @@ Partial Public Class Form1
                         End Try
 
                     Else
-                        MessageBox.Show(Taal.ongeldig1)
+                        MessageBox.Show(Taal.ongeldigeversie)
                     End If
                 Else
                     MessageBox.Show(Taal.openen)

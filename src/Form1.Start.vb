@@ -246,7 +246,7 @@ Partial Public Class Form1
                     My.Computer.Registry.SetValue("HKEY_LOCAL_MACHINE\SOFTWARE\GTW\", "AceIt", FolderBrowserDialog1.SelectedPath)
                     TextBox3.Text = FolderBrowserDialog1.SelectedPath
                 Else
-                    MessageBox.Show(Taal.aceit1)
+                    MessageBox.Show(Taal.aceitniet)
                 End If
             End If
         End If
@@ -329,7 +329,7 @@ FileShare.ReadWrite)
                 Timer1.Stop()
                 Timer1.Start()
             Else
-                MessageBox.Show(Taal.aceit1)
+                MessageBox.Show(Taal.aceitniet)
             End If
         End If
     End Sub

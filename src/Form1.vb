@@ -54,7 +54,7 @@ Partial Public Class Form1
                 Form2.Label2.Font = zijkantlettertype
                 Form2.Timer1.Start()
             Else
-                MessageBox.Show(Taal.aceit1)
+                MessageBox.Show(Taal.aceitniet)
                 Me.Enabled = True
             End If
         Else
@@ -223,7 +223,7 @@ Partial Public Class Form1
                             MessageBox.Show(Taal.lezen)
                         End Try
                     Else
-                        MessageBox.Show(Taal.ongeldig1)
+                        MessageBox.Show(Taal.ongeldigeversie)
                     End If
                 Else
                     MessageBox.Show(Taal.bestaatniet)

@@ -124,7 +124,7 @@ Class Form6
             Process.Start(p1)
         Catch ex As Exception
             ' Without AceIt there is nothing to wait for.
-            MessageBox.Show(Taal.aceit1)
+            MessageBox.Show(Taal.aceitniet)
             pogingen = 20
         End Try
         Threading.Thread.Sleep(250)

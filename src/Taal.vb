@@ -51,7 +51,7 @@ Module Taal
     ''' Reports that the expected program was not found in the chosen folder. It pairs with mstsniet
     ''' for the second folder, while aceitgew and mstsgew confirm that a folder setting changed.
     ''' </summary>
-    Public aceit1 As String
+    Public aceitniet As String
     ''' <summary>
     ''' Two pieces rather than one sentence. The first piece ends with an opening quote and the
     ''' second starts with the closing quote, so a font name n placed between them yields a complete
@@ -66,7 +66,7 @@ Module Taal
     ''' </summary>
     Public openen As String
     Public lezen As String
-    Public ongeldig1 As String
+    Public ongeldigeversie As String
     Public bestaatniet As String
     Public datanietg As String
     Public incompleet As String
@@ -394,11 +394,11 @@ Module Taal
         kannietdown = "Kon databestand niet downloaden, probeer later opnieuw!"
         kannietverb = "Kon niet verbinden met databestand, probeer later opnieuw!"
         verbnogm = "Kon niet verbinden, probeer later opnieuw!"
-        aceit1 = "AceIt niet gevonden op opgegeven locatie!"
+        aceitniet = "AceIt niet gevonden op opgegeven locatie!"
         letterverd = {"Lettertype """, """ bestaat niet, Verdana wordt gebruikt!"}
         openen = "Fout bij openen; bestand ongeldig!"
         lezen = "Fout bij inlezen!"
-        ongeldig1 = "Fout bij openen; bestand ongeldig of verouderde versie!"
+        ongeldigeversie = "Fout bij openen; bestand ongeldig of verouderde versie!"
         bestaatniet = "Fout bij openen; bestand bestaat niet!"
         incompleet = "Fout bij openen; bestanden incompleet!"
         databest = "Nieuw databestand gemaakt"
@@ -673,13 +673,13 @@ Module Taal
         kannietdown = "Can't downloaden database, please try later!"
         kannietverb = "Can't connect with database, please try later!"
         verbnogm = "Can't connect, please try later!"
-        aceit1 = "AceIt not found at specified location!"
+        aceitniet = "AceIt not found at specified location!"
         ' English pair for the missing-font message. The font name goes between the two pieces,
         ' and the closing quote starts the second piece.
         letterverd = {"Font """, """ doesn't exist, Verdana is used!"}
         openen = "Error by opening: Invalid file selected!"
         lezen = "Error reading!"
-        ongeldig1 = "Error by opening: Invalid or outdated file selected!"
+        ongeldigeversie = "Error by opening: Invalid or outdated file selected!"
         bestaatniet = "Error by opening: file not exist!"
         incompleet = "Error by opening: incomplete files!"
         databest = "Newdatabase created"
@@ -969,13 +969,13 @@ Module Taal
         kannietdown = "Kann Datenbank nicht Downloaden, bitte versuchen Sie es später nochmals!"
         kannietverb = "Kann nicht Verbinden mit Datenbank, bitte versuchen Sie es später nochmals!"
         verbnogm = "Kann nicht Verbinden, bitte versuchen Sie es später nochmals!"
-        aceit1 = "AceIt nicht gefunden auf der angegebenen Speicherort!"
+        aceitniet = "AceIt nicht gefunden auf der angegebenen Speicherort!"
         ' German pair for the missing-font message. The font name is placed between the two
         ' pieces, the same as in the other languages.
         letterverd = {"Schriftart """, """ nicht vorhanden, Verdana ist verwendet!"}
         openen = "Fehler beim Öffnen; Datei ist ungültig!"
         lezen = "Fehler beim Lesen!"
-        ongeldig1 = "Fehler beim Öffnen; Datei ist ungültig oder veraltete!"
+        ongeldigeversie = "Fehler beim Öffnen; Datei ist ungültig oder veraltete!"
         bestaatniet = "Fehler beim Öffnen, Datei existiert nicht!"
         incompleet = "Fehler beim Öffnen, unvollständige Dateien!"
         databest = "Neue Datenbank erstellte"

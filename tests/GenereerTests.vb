@@ -45,7 +45,7 @@ Public Class GenereerTests
                    f.TextBox3.Text = Map
                    Ui.Klik(f.Button1)
                    Ui.Wacht(Function() Ui.Meldingen.Count > 0, 3000)
-                   Assert.Equal({Taal.aceit1}, Ui.Meldingen)
+                   Assert.Equal({Taal.aceitniet}, Ui.Meldingen)
                    Assert.True(f.Enabled)
                    f.TextBox3.Text = omvormer
                    Ui.Klik(f.Button1)

@@ -12,7 +12,7 @@ Public Class InstellingenTests
                    Ui.Klik(f.Button2)
                    Ui.KiesMap(f.FolderBrowserDialog2, Map)
                    Ui.Klik(f.Button9)
-                   Assert.Equal({Taal.aceit1, Taal.mstsniet}, Ui.Meldingen)
+                   Assert.Equal({Taal.aceitniet, Taal.mstsniet}, Ui.Meldingen)
                    Assert.Equal({"", ""}, {f.TextBox3.Text, f.TextBox4.Text})
                    Ui.KiesMap(f.FolderBrowserDialog1, AceItMap)
                    Ui.Klik(f.Button2)

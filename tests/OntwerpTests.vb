@@ -163,7 +163,7 @@ Public Class OntwerpTests
                    f.TextBox3.Text = Map
                    Ui.Klik(f.Button1)
                    Assert.True(Ui.Wacht(Function() f.Enabled))
-                   Assert.Equal({Taal.aceit1}, Ui.Meldingen)
+                   Assert.Equal({Taal.aceitniet}, Ui.Meldingen)
                End Sub)
     End Sub
 
@@ -193,7 +193,7 @@ Public Class OntwerpTests
                    File.WriteAllText(Path.Combine(PlugIns, "Testontwerp.best"), f.EncryptString("Savedversion2‡Tester"))
                    Ui.KiesBestand(f.OpenFileDialog2, Path.Combine(PlugIns, "Testontwerp.best"))
                    Ui.Klik(f.Button34)
-                   Assert.Equal({Taal.nietjuist, Taal.ongeldig1}, Ui.Meldingen)
+                   Assert.Equal({Taal.nietjuist, Taal.ongeldigeversie}, Ui.Meldingen)
                    Assert.False(Editor.Visible)
                End Sub)
     End Sub
