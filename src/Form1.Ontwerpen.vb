@@ -264,7 +264,7 @@ Partial Public Class Form1
     ''' counter plus one, ListBox7's item count as the total, and the name of the selected ListView1
     ''' item, so a selection must still exist while the download runs.
     ''' </summary>
-    Private Sub OnDownloadProgressChanged2(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
+    Private Sub OnDesignDownloadProgressChanged(ByVal sender As Object, ByVal e As DownloadProgressChangedEventArgs)
         Dim fileSize As Long = e.TotalBytesToReceive
         Dim bytesReceived As Long = e.BytesReceived
         Dim percentage As Integer = e.ProgressPercentage
@@ -276,7 +276,7 @@ Partial Public Class Form1
     End Sub
 
 
-    Private Sub OnFileDownloadCompleted2(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
+    Private Sub OnDesignDownloadCompleted(ByVal sender As Object, ByVal e As AsyncCompletedEventArgs)
 
 
     End Sub
@@ -291,12 +291,12 @@ Partial Public Class Form1
 
             down.Credentials = New NetworkCredential("USERNAME_PLACEHOLDER", "PASSWORD_PLACEHOLDER")
             ' Both handlers are attached to the shared WebClient in down before the request
-            ' starts, so the first progress event already reaches OnDownloadProgressChanged2;
+            ' starts, so the first progress event already reaches OnDesignDownloadProgressChanged;
             ' those of an earlier click are removed first, so each event arrives once.
-            RemoveHandler down.DownloadProgressChanged, AddressOf OnDownloadProgressChanged2
-            RemoveHandler down.DownloadFileCompleted, AddressOf OnFileDownloadCompleted2
-            AddHandler down.DownloadProgressChanged, AddressOf OnDownloadProgressChanged2
-            AddHandler down.DownloadFileCompleted, AddressOf OnFileDownloadCompleted2
+            RemoveHandler down.DownloadProgressChanged, AddressOf OnDesignDownloadProgressChanged
+            RemoveHandler down.DownloadFileCompleted, AddressOf OnDesignDownloadCompleted
+            AddHandler down.DownloadProgressChanged, AddressOf OnDesignDownloadProgressChanged
+            AddHandler down.DownloadFileCompleted, AddressOf OnDesignDownloadCompleted
 
             ' Form4 is shown and counter reset before the request, so the progress handler finds
             ' the window open and displays file number 1.
